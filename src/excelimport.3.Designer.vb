@@ -1,0 +1,4 @@
+Partial Class excelimport
+    Inherits System.Windows.Forms.Form
+
+End Class
