@@ -395,7 +395,7 @@ Partial Public Class Data1
 
     End Function
 
-    Private Sub Data1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Data1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' When setDm(90) returns False the application exits and none of the form setup below
