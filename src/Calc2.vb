@@ -62,6 +62,10 @@ Public Class Calc2
     End Sub
 
     Private Sub CalculateButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculateButton.Click
+        On Error Resume Next
+        Summary.Visible = True
+        Summary.BringToFront()
+        Summary.ViewsummaryButton.PerformClick()
     End Sub
 
 #Region "Navigation Buttons"

@@ -172,7 +172,7 @@ Module MyUnitsModule
         Calc2.CleanLabel2.Text = HeatTransferCoefficientUnit
         Calc2.FouledLabel2.Text = HeatTransferCoefficientUnit
         Calc2.AssumedLabel2.Text = HeatTransferCoefficientUnit
-        Calc2.DirtfactorLabel2.Text = HeatTransferCoefficientUnit
+        Calc2.DirtfactorLabel2.Text = FoulingFactorUnit
         Calc2.CalculatedLabel2.Text = Pressuredropunit
         Calc2.MaximumLabel2.Text = Pressuredropunit
         Calc2.calculatedtubelengthLabel2.Text = LengthUnit

@@ -118,7 +118,7 @@ Public Class Summary
             SummaryRichTextBox.Text += "Tube to Tube Clearance: " & Data1.CLTextBox.Text & " " & Data1.CLUnitLabel.Text & vbCrLf
             SummaryRichTextBox.Text += "BWG: " & Data1.TubegaugeTextBox.Text & vbCrLf
             SummaryRichTextBox.Text += "Tube Length: " & Data1.TubelengthTextBox.Text & " " & Data1.TubelengthunitLabel.Text & vbCrLf
-            SummaryRichTextBox.Text += "Tube Thickness: " & Data1.TubethicknessTextBox.Text & " " & Data1.TubethicknessTextBox.Text & " " & Data1.TubethicknessunitLabel.Text & vbCrLf
+            SummaryRichTextBox.Text += "Tube Thickness: " & Data1.TubethicknessTextBox.Text & " " & Data1.TubethicknessunitLabel.Text & vbCrLf
             SummaryRichTextBox.Text += "Tube Material of Construction: " & Data1.TubematerialofconstructionTextBox.Text & vbCrLf
             SummaryRichTextBox.Text += "Thermal Conductivity of Tube Material: " & Data1.ThermalconductivityoftubematerialTextBox.Text & " " & Data1.ThermalconductivityoftubematerialunitLabel.Text & vbCrLf
             If Data1.TubearrangementsquareRadioButton.Checked = True Then
@@ -127,7 +127,7 @@ Public Class Summary
             If Data1.TubearrangementtriangularRadioButton.Checked = True Then
                 SummaryRichTextBox.Text += "Tube Arrangement: Triangular Pitch" & vbCrLf
             End If
-            SummaryRichTextBox.Text += "Number of Tubes: " & Calc2.NumberoftubesTextBox.Text & " Tubes" & vbCrLf
+            SummaryRichTextBox.Text += "Number of Tubes: " & Calc2.NumberoftubesLabel1.Text & " Tubes" & vbCrLf
             SummaryRichTextBox.Text += "Number of Tubes per Pass: " & Calc2.NumberoftubesperpassLabel1.Text & " Tubes" & vbCrLf
             SummaryRichTextBox.Text += "Tube Length: " & Calc2.CalculatedtubelengthLabel1.Text & " " & Calc2.calculatedtubelengthLabel2.Text & vbCrLf
             ' The weir height appears only when the option checked here is set.
@@ -448,7 +448,7 @@ Public Class Summary
             SummaryRichTextBox.Text += "Tube to Tube Clearance: " & Data1.CLTextBox.Text & " " & Data1.CLUnitLabel.Text & vbCrLf
             SummaryRichTextBox.Text += "BWG: " & Data1.TubegaugeTextBox.Text & vbCrLf
             SummaryRichTextBox.Text += "Tube Length: " & Data1.TubelengthTextBox.Text & " " & Data1.TubelengthunitLabel.Text & vbCrLf
-            SummaryRichTextBox.Text += "Tube Thickness: " & Data1.TubethicknessTextBox.Text & " " & Data1.TubethicknessTextBox.Text & " " & Data1.TubethicknessunitLabel.Text & vbCrLf
+            SummaryRichTextBox.Text += "Tube Thickness: " & Data1.TubethicknessTextBox.Text & " " & Data1.TubethicknessunitLabel.Text & vbCrLf
             SummaryRichTextBox.Text += "Tube Material of Construction: " & Data1.TubematerialofconstructionTextBox.Text & vbCrLf
             SummaryRichTextBox.Text += "Thermal Conductivity of Tube Material: " & Data1.ThermalconductivityoftubematerialTextBox.Text & " " & Data1.ThermalconductivityoftubematerialunitLabel.Text & vbCrLf
             If Data1.TubearrangementsquareRadioButton.Checked = True Then
@@ -457,7 +457,7 @@ Public Class Summary
             If Data1.TubearrangementtriangularRadioButton.Checked = True Then
                 SummaryRichTextBox.Text += "Tube Arrangement: Triangular Pitch" & vbCrLf
             End If
-            SummaryRichTextBox.Text += "Number of Tubes: " & Calc2.NumberoftubesTextBox.Text & " Tubes" & vbCrLf
+            SummaryRichTextBox.Text += "Number of Tubes: " & Calc2.NumberoftubesLabel1.Text & " Tubes" & vbCrLf
             SummaryRichTextBox.Text += "Number of Tubes per Pass: " & Calc2.NumberoftubesperpassLabel1.Text & " Tubes" & vbCrLf
             SummaryRichTextBox.Text += "Tube Length: " & Calc2.CalculatedtubelengthLabel1.Text & " " & Calc2.calculatedtubelengthLabel2.Text & vbCrLf
             If Data1.InstalledCheckBox.Checked = True Then
