@@ -3,11 +3,31 @@ Imports KettleReboilerDemo.My
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Answers the program's message boxes while a step runs: each box is recorded and closed with
-''' the given answer.
+''' Steps shared by the tests: the program's default form instances, the Start and Results
+''' clicks of a demo example, and answers to the message boxes a step shows.
 ''' </summary>
 Friend Module TestHelpers
 
+    Friend ReadOnly Property Forms As MyProject.MyForms
+        Get
+            Return MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>The main window as the program starts it, an example chosen and Start pressed.</summary>
+    Friend Sub StartExample(ByVal example As String)
+        Forms.Mainform.Show()
+        Forms.Mainform.ExampleComboBox.Text = example
+        Forms.Mainform.MainstartButton.PerformClick()
+    End Sub
+
+    ''' <summary>Results on Data1's last tab, as a user presses it.</summary>
+    Friend Sub PressResults()
+        Forms.Data1.TabControl1.SelectedTab = Forms.Data1.TabP9
+        Forms.Data1.Data8NextButton.PerformClick()
+    End Sub
+
+    ''' <summary>Runs a step, recording each message box it shows and closing it with the answer.</summary>
     Friend Function Answering(ByVal answer As DialogResult, ByVal stepToRun As Action) As List(Of String)
         Dim seen As New List(Of String)
         Dim timer As New Timer With {.Interval = 50}
@@ -28,11 +48,5 @@ Friend Module TestHelpers
         End Try
         Return seen
     End Function
-
-    Friend ReadOnly Property Forms As MyProject.MyForms
-        Get
-            Return MyProject.Forms
-        End Get
-    End Property
 
 End Module
