@@ -23,9 +23,23 @@ Friend Module TestHelpers
 
     ''' <summary>Results on Data1's last tab, as a user presses it.</summary>
     Friend Sub PressResults()
-        Forms.Data1.TabControl1.SelectedTab = Forms.Data1.TabP9
-        Forms.Data1.Data8NextButton.PerformClick()
+        Press(Forms.Data1.Data8NextButton)
     End Sub
+
+    ''' <summary>Brings the button's tab forward, as a user does, and clicks it.</summary>
+    Friend Sub Press(ByVal button As Button)
+        Dim parent As Control = button.Parent
+        Do While parent IsNot Nothing
+            If TypeOf parent Is TabPage Then CType(parent.Parent, TabControl).SelectedTab = CType(parent, TabPage)
+            parent = parent.Parent
+        Loop
+        button.PerformClick()
+    End Sub
+
+    ''' <summary>The sample files shipped in samples/, copied beside the tests.</summary>
+    Friend Function Sample(ByVal name As String) As String
+        Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "samples", name)
+    End Function
 
     ''' <summary>Runs a step, recording each message box it shows and closing it with the answer.</summary>
     Friend Function Answering(ByVal answer As DialogResult, ByVal stepToRun As Action) As List(Of String)
