@@ -137,10 +137,4 @@ Public Class DatabaseTests
         Assert.False(File.Exists(saved))
     End Sub
 
-    <Fact>
-    Public Sub DatabaseLocationIsWrittenForView()
-        Forms.Mainform.SetLocationToolStripMenuItem.PerformClick()
-        Assert.True(Forms.Paths.Visible)
-    End Sub
-
 End Class

@@ -1,0 +1,111 @@
+Imports System.Drawing.Printing
+
+''' <summary>
+''' Jobs 6, 7 and 16 to 19: printing the summary, the case list, the database location, the
+''' reference tables, the calculation settings, and About, help and exit.
+''' </summary>
+Public Class OtherJobsTests
+
+    <Fact>
+    Public Sub SummaryPrintsPageByPageToTheEnd()
+        StartExample("Demo Example 1 - SI Units")
+        PressResults()
+        Forms.Calc2.SummaryButton.PerformClick()
+        Dim document As PrintDocument = Forms.Summary.PrintDocument1
+        Dim pages As Integer = 0
+        Dim lastAskedForMore As Boolean = True
+        AddHandler document.PrintPage, Sub(sender, e)
+                                           pages += 1
+                                           lastAskedForMore = e.HasMorePages
+                                       End Sub
+        document.PrintController = New PreviewPrintController()
+
+        document.Print()
+
+        Assert.True(pages > 1)
+        Assert.False(lastAskedForMore)
+    End Sub
+
+    <Fact>
+    Public Sub CaseListCollectsCasesAndDeletesOne()
+        StartExample("Demo Example 1 - SI Units")
+        PressResults()
+        Forms.Mainform.CaseListCheckBox.Checked = False
+        Forms.Mainform.CaseListCheckBox.Checked = True
+        Forms.CasesForm.Show()
+        Forms.CasesForm.ClearButton.PerformClick()
+
+        Answering(DialogResult.OK, Sub() Forms.Calc2.AddCaseButton.PerformClick())
+
+        Dim grid As DataGridView = Forms.CasesForm.DataGridView1
+        Assert.Equal(2, grid.ColumnCount)
+        Assert.Equal("0.000725 m2'K/W", grid.Rows(76).Cells(1).Value)
+        Answering(DialogResult.Yes, Sub() Forms.CasesForm.ComboBox2.SelectedItem = "Case1")
+        Assert.Equal(1, grid.ColumnCount)
+
+        Forms.Mainform.NewCaseToolStripMenuItem.PerformClick()
+        Assert.False(Forms.Calc2.Visible)
+        Assert.False(Forms.Data1.Visible)
+        Forms.Mainform.CaseListCheckBox.Checked = False
+    End Sub
+
+    <Fact>
+    Public Sub DatabaseLocationIsWrittenAndViewStartsIt()
+        Forms.Mainform.Show()
+        Forms.Mainform.SetLocationToolStripMenuItem.PerformClick()
+        Forms.Paths.RadioButton2.Checked = True
+
+        Dim location As String = IO.File.ReadAllLines(IO.Path.Combine(Application.StartupPath, "dblocation.txt"))(0)
+        Assert.Equal(Forms.Paths.PathTextBox.Text, location)
+        Dim seen = Answering(DialogResult.OK, Sub() Forms.Mainform.ViewToolStripMenuItem1.PerformClick())
+        Assert.Contains(seen, Function(text) text.StartsWith("An error has occurred"))
+    End Sub
+
+    <Fact>
+    Public Sub ReferenceTablesOpenWithTheirData()
+        Forms.Mainform.Show()
+        Forms.Mainform.BWGToolStripMenuItem.PerformClick()
+        Forms.BWGForm.BWGComboBox.SelectedIndex = 0
+        Assert.NotEqual("", Forms.BWGForm.ThicknessLabel.Text)
+
+        Forms.Mainform.OverallHeatTransferCoefficientsToolStripMenuItem.PerformClick()
+        Assert.True(Forms.UForm.DataGridView1.RowCount > 1)
+        Forms.Mainform.FilmHeatTransferCoefficientsToolStripMenuItem.PerformClick()
+        Assert.True(Forms.hForm.DataGridView1.RowCount > 1)
+
+        Forms.Mainform.MaterialsThermalConductivitiesToolStripMenuItem.PerformClick()
+        Dim materials = Application.OpenForms.OfType(Of MaterialThermalConductivity)().Last()
+        materials.ListBox1.SelectedIndex = 1
+        Assert.Equal(1, materials.ListBox4.SelectedIndex)
+    End Sub
+
+    <Fact>
+    Public Sub CalculationSettingsRestoreTheDefaults()
+        StartExample("Demo Example 1 - SI Units")
+        Forms.Mainform.SettingsButton.PerformClick()
+        Dim settings As DefaultCalculationSettings = Forms.DefaultCalculationSettings
+        Assert.Equal("50", settings.maximumnumberofiterationsTextBox.Text)
+
+        settings.maximumnumberofiterationsTextBox.Text = "7"
+        Answering(DialogResult.Yes, Sub() settings.RestoreButton.PerformClick())
+
+        Assert.Equal("50", settings.maximumnumberofiterationsTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AboutHelpAndExitAnswer()
+        Forms.Mainform.Show()
+        Forms.Mainform.MainabouButton.PerformClick()
+        Assert.True(Forms.Aboutver.Visible)
+        Dim seen = Answering(DialogResult.OK, Sub() Forms.Aboutver.AcknowledgemementaboutButton.PerformClick())
+        Assert.Contains(seen, Function(text) text.Contains("Process Heat Transfer"))
+
+        seen = Answering(DialogResult.OK, Sub() Forms.Mainform.MainhelpButton.PerformClick())
+        Assert.Contains(seen, Function(text) text.StartsWith("An error has occurred"))
+
+        seen = Answering(DialogResult.No, Sub() Forms.Mainform.MainexitsoftwareButton.PerformClick())
+        Assert.Contains("Are you sure you want to Exit?", seen)
+        Assert.True(Forms.Mainform.Visible)
+    End Sub
+
+End Class
