@@ -2961,7 +2961,7 @@ Partial Class Data1
         'ToolStripStatusLabel5
         '
         Me.ToolStripStatusLabel5.Name = "ToolStripStatusLabel5"
-        Me.ToolStripStatusLabel5.Text = "Units:"
+        Me.ToolStripStatusLabel5.Text = "Results are on the last tab"
         '
         'ToolStripStatusLabel6
         '

@@ -130,7 +130,7 @@ Partial Class UnitConverter
         'ScientificRadioButton
         '
         Me.ScientificRadioButton.AutoSize = True
-        Me.ScientificRadioButton.Location = New System.Drawing.Point(90, 20)
+        Me.ScientificRadioButton.Location = New System.Drawing.Point(110, 20)
         Me.ScientificRadioButton.Name = "ScientificRadioButton"
         Me.ScientificRadioButton.TabIndex = 1
         Me.ScientificRadioButton.Text = "Scientific"
@@ -138,7 +138,7 @@ Partial Class UnitConverter
         'FixedRadioButton
         '
         Me.FixedRadioButton.AutoSize = True
-        Me.FixedRadioButton.Location = New System.Drawing.Point(180, 20)
+        Me.FixedRadioButton.Location = New System.Drawing.Point(220, 20)
         Me.FixedRadioButton.Name = "FixedRadioButton"
         Me.FixedRadioButton.TabIndex = 2
         Me.FixedRadioButton.Text = "Fixed"

@@ -108,7 +108,6 @@ Partial Class xml_importer
         Me.SIRadioButton.Name = "SIRadioButton"
         Me.SIRadioButton.TabIndex = 2
         Me.SIRadioButton.Text = "SI Units"
-        Me.SIRadioButton.Enabled = False
         '
         'USRadioButton
         '
@@ -117,7 +116,6 @@ Partial Class xml_importer
         Me.USRadioButton.Name = "USRadioButton"
         Me.USRadioButton.TabIndex = 3
         Me.USRadioButton.Text = "US Units"
-        Me.USRadioButton.Enabled = False
         '
         'ComponentLabel
         '
@@ -237,7 +235,7 @@ Partial Class xml_importer
         Me.KLabel.Location = New System.Drawing.Point(672, 48)
         Me.KLabel.Name = "KLabel"
         Me.KLabel.TabIndex = 18
-        Me.KLabel.Text = "Liquid thermal conductivity"
+        Me.KLabel.Text = "Liquid thermal cond."
         '
         'KUnitLabel
         '
@@ -333,7 +331,7 @@ Partial Class xml_importer
         Me.KvLabel.Location = New System.Drawing.Point(422, 188)
         Me.KvLabel.Name = "KvLabel"
         Me.KvLabel.TabIndex = 30
-        Me.KvLabel.Text = "Vapour thermal conductivity"
+        Me.KvLabel.Text = "Vapour thermal cond."
         '
         'KvUnitLabel
         '
@@ -568,7 +566,7 @@ Partial Class xml_importer
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(910, 500)
+        Me.ClientSize = New System.Drawing.Size(930, 500)
         Me.Controls.Add(Me.OpenButton)
         Me.Controls.Add(Me.FileTextBox)
         Me.Controls.Add(Me.SIRadioButton)
