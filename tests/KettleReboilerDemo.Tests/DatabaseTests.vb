@@ -119,6 +119,11 @@ Public Class DatabaseTests
         import.simportedinlettempTextBox.Text = "kept"
         Press(import.importvaluesButton)
         Assert.Equal("kept", import.simportedinlettempTextBox.Text)
+
+        Answering(DialogResult.OK, Sub() Press(import.importsaecellrefButton))
+        import.SheetnameTextBox.Text = ""
+        Answering(DialogResult.OK, Sub() Press(import.impportloadcellsrefButton))
+        Assert.Equal("NoSuchSheet", import.SheetnameTextBox.Text)
     End Sub
 
     <Fact>
