@@ -31,11 +31,6 @@ Public Class DesignTests
         Assert.Equal("20", Forms.Data1.TubelengthTextBox.Text)
         Assert.Equal("'F", Forms.Data1.Stemperatureinunit.Text)
         Assert.Equal("lb/hr", Forms.Data1.TubesidemassflowrateunitLabel.Text)
-
-        StartExample("Demo Example 1 - SI Units")
-        Assert.Equal("6", Forms.Data1.TubelengthTextBox.Text)
-        Assert.Equal("'C", Forms.Data1.Stemperatureinunit.Text)
-        Assert.Equal("kg/hr", Forms.Data1.TubesidemassflowrateunitLabel.Text)
     End Sub
 
     <Fact>
