@@ -5,6 +5,7 @@ Public Class DesignTests
 
     <Fact>
     Public Sub MainWindowStartsWithExampleOne()
+        Forms.Mainform = Nothing
         Forms.Mainform.Show()
 
         Assert.Equal("Demo Example 1 - SI Units", Forms.Mainform.ExampleComboBox.Text)
