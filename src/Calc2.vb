@@ -145,9 +145,9 @@ Public Class Calc2
             If MsgBox("Add this as a Case? ", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Add Case") = MsgBoxResult.Ok Then
                 CasesForm.Visible = True
                 CasesForm.BringToFront()
+                CasesForm.DataGridView1.SelectionMode = DataGridViewSelectionMode.FullRowSelect
                 AddCasetoGrid(CasesForm.DataGridView1)
                 CasesForm.DataGridView1.AutoResizeColumns()
-                CasesForm.DataGridView1.SelectionMode = DataGridViewSelectionMode.FullRowSelect
                 ' A missing "Col1" column throws here and is reported by the Catch block.
                 CasesForm.DataGridView1.Columns("Col1").Frozen = True
                 'Disable sorting for all columns

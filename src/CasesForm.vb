@@ -88,13 +88,12 @@ Public Class CasesForm
         Dim result As String = ""
         ' Columns are walked in display order and hidden ones are skipped, so a reordered grid
         ' copies as the user sees it.
-        Dim col As DataGridViewColumn = dgv.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
+        Dim visibleColumns = From c As DataGridViewColumn In dgv.Columns Where c.Visible Order By c.DisplayIndex
 
         'Getting the header value of the data gridview column and storing it in result
-        Do
+        For Each col As DataGridViewColumn In visibleColumns
             result &= col.HeaderText & vbTab
-            col = dgv.Columns.GetNextColumn(col, DataGridViewElementStates.Visible, DataGridViewElementStates.None)
-        Loop While (col IsNot Nothing)
+        Next
         'Clean last vbTab at the end by taking a substring of the result variable
         result = result.Substring(0, result.Length - 1)
 
@@ -105,8 +104,7 @@ Public Class CasesForm
 
         ' Get each row's cell values.
         For Each dbr As DataGridViewRow In dgv.Rows
-            col = dgv.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
-            Do
+            For Each col As DataGridViewColumn In visibleColumns
                 'Populate the result variable with data from the datagridview (dgv)
                 If dbr.Cells(col.Index).Value IsNot Nothing Then
                     result &= dbr.Cells(col.Index).Value.ToString
@@ -114,8 +112,7 @@ Public Class CasesForm
                 ' The tab is added even for an empty cell, so every line keeps the same number of
                 ' fields as the header.
                 result &= vbTab
-                col = dgv.Columns.GetNextColumn(col, DataGridViewElementStates.Visible, DataGridViewElementStates.None)
-            Loop While (col IsNot Nothing)
+            Next
 
             'Again take a substring of result and clean it from the trailing tab
             result = result.Substring(0, result.Length - 1)

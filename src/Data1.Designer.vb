@@ -781,6 +781,7 @@ Partial Class Data1
         '
         Me.TubesideIsothermalCheckBox.AutoSize = True
         Me.TubesideIsothermalCheckBox.Location = New System.Drawing.Point(368, 74)
+        Me.TubesideIsothermalCheckBox.Size = New System.Drawing.Size(81, 17)
         Me.TubesideIsothermalCheckBox.Name = "TubesideIsothermalCheckBox"
         Me.TubesideIsothermalCheckBox.Text = "Isothermal"
         '
@@ -828,6 +829,7 @@ Partial Class Data1
         '
         Me.TubesidemassflowratecalculateCheckBox.AutoSize = True
         Me.TubesidemassflowratecalculateCheckBox.Location = New System.Drawing.Point(368, 128)
+        Me.TubesidemassflowratecalculateCheckBox.Size = New System.Drawing.Size(124, 17)
         Me.TubesidemassflowratecalculateCheckBox.Name = "TubesidemassflowratecalculateCheckBox"
         Me.TubesidemassflowratecalculateCheckBox.Text = "Check to calculate"
         '
@@ -835,6 +837,7 @@ Partial Class Data1
         '
         Me.TubeSideLatentHeatRadioButton.AutoSize = True
         Me.TubeSideLatentHeatRadioButton.Location = New System.Drawing.Point(10, 155)
+        Me.TubeSideLatentHeatRadioButton.Size = New System.Drawing.Size(89, 17)
         Me.TubeSideLatentHeatRadioButton.Name = "TubeSideLatentHeatRadioButton"
         Me.TubeSideLatentHeatRadioButton.Text = "Latent heat:"
         Me.TubeSideLatentHeatRadioButton.Enabled = False
@@ -858,6 +861,7 @@ Partial Class Data1
         '
         Me.TubeSideEnthalpyRadioButton.AutoSize = True
         Me.TubeSideEnthalpyRadioButton.Location = New System.Drawing.Point(10, 182)
+        Me.TubeSideEnthalpyRadioButton.Size = New System.Drawing.Size(162, 17)
         Me.TubeSideEnthalpyRadioButton.Name = "TubeSideEnthalpyRadioButton"
         Me.TubeSideEnthalpyRadioButton.Text = "Enthalpy at mean temp.:"
         Me.TubeSideEnthalpyRadioButton.Enabled = False
@@ -981,6 +985,7 @@ Partial Class Data1
         '
         Me.TubesidePrandtlnumbeCheckBox.AutoSize = True
         Me.TubesidePrandtlnumbeCheckBox.Location = New System.Drawing.Point(368, 317)
+        Me.TubesidePrandtlnumbeCheckBox.Size = New System.Drawing.Size(124, 17)
         Me.TubesidePrandtlnumbeCheckBox.Name = "TubesidePrandtlnumbeCheckBox"
         Me.TubesidePrandtlnumbeCheckBox.Text = "Check to calculate"
         '
@@ -1028,6 +1033,7 @@ Partial Class Data1
         '
         Me.TubesideIgnoreviscCheckBox.AutoSize = True
         Me.TubesideIgnoreviscCheckBox.Location = New System.Drawing.Point(368, 371)
+        Me.TubesideIgnoreviscCheckBox.Size = New System.Drawing.Size(219, 17)
         Me.TubesideIgnoreviscCheckBox.Name = "TubesideIgnoreviscCheckBox"
         Me.TubesideIgnoreviscCheckBox.Text = "Ignore the wall viscosity correction"
         '
@@ -1055,6 +1061,7 @@ Partial Class Data1
         '
         Me.TubesidespecificgravityCheckBox.AutoSize = True
         Me.TubesidespecificgravityCheckBox.Location = New System.Drawing.Point(368, 398)
+        Me.TubesidespecificgravityCheckBox.Size = New System.Drawing.Size(124, 17)
         Me.TubesidespecificgravityCheckBox.Name = "TubesidespecificgravityCheckBox"
         Me.TubesidespecificgravityCheckBox.Text = "Check to calculate"
         '
@@ -1195,6 +1202,7 @@ Partial Class Data1
         '
         Me.ScheckifthecomponentisamixtureCheckBox.AutoSize = True
         Me.ScheckifthecomponentisamixtureCheckBox.Location = New System.Drawing.Point(288, 74)
+        Me.ScheckifthecomponentisamixtureCheckBox.Size = New System.Drawing.Size(63, 17)
         Me.ScheckifthecomponentisamixtureCheckBox.Name = "ScheckifthecomponentisamixtureCheckBox"
         Me.ScheckifthecomponentisamixtureCheckBox.Text = "Mixture"
         '
@@ -1239,6 +1247,7 @@ Partial Class Data1
         '
         Me.SisithermalCheckBox.AutoSize = True
         Me.SisithermalCheckBox.Location = New System.Drawing.Point(308, 20)
+        Me.SisithermalCheckBox.Size = New System.Drawing.Size(81, 17)
         Me.SisithermalCheckBox.Name = "SisithermalCheckBox"
         Me.SisithermalCheckBox.Text = "Isothermal"
         '
@@ -1286,6 +1295,7 @@ Partial Class Data1
         '
         Me.SvapourmassflowCheckBox.AutoSize = True
         Me.SvapourmassflowCheckBox.Location = New System.Drawing.Point(308, 74)
+        Me.SvapourmassflowCheckBox.Size = New System.Drawing.Size(73, 17)
         Me.SvapourmassflowCheckBox.Name = "SvapourmassflowCheckBox"
         Me.SvapourmassflowCheckBox.Text = "Calculate"
         '
@@ -1326,6 +1336,7 @@ Partial Class Data1
         '
         Me.SenterlatentheatdataRadioButton.AutoSize = True
         Me.SenterlatentheatdataRadioButton.Location = New System.Drawing.Point(10, 20)
+        Me.SenterlatentheatdataRadioButton.Size = New System.Drawing.Size(145, 17)
         Me.SenterlatentheatdataRadioButton.Name = "SenterlatentheatdataRadioButton"
         Me.SenterlatentheatdataRadioButton.Text = "Enter latent heat data"
         '
@@ -1333,6 +1344,7 @@ Partial Class Data1
         '
         Me.SenterenthalpydataRadioButton.AutoSize = True
         Me.SenterenthalpydataRadioButton.Location = New System.Drawing.Point(194, 20)
+        Me.SenterenthalpydataRadioButton.Size = New System.Drawing.Size(133, 17)
         Me.SenterenthalpydataRadioButton.Name = "SenterenthalpydataRadioButton"
         Me.SenterenthalpydataRadioButton.Text = "Enter enthalpy data"
         '
@@ -1558,12 +1570,13 @@ Partial Class Data1
         Me.Label29.Location = New System.Drawing.Point(737, 153)
         Me.Label29.Name = "Label29"
         Me.Label29.Size = New System.Drawing.Size(80, 18)
-        Me.Label29.Text = "(density units)"
+        Me.Label29.Text = ""
         '
         'SOpenVapourDensityCalculatorCheckBox
         '
         Me.SOpenVapourDensityCalculatorCheckBox.AutoSize = True
         Me.SOpenVapourDensityCalculatorCheckBox.Location = New System.Drawing.Point(823, 150)
+        Me.SOpenVapourDensityCalculatorCheckBox.Size = New System.Drawing.Size(78, 17)
         Me.SOpenVapourDensityCalculatorCheckBox.Name = "SOpenVapourDensityCalculatorCheckBox"
         Me.SOpenVapourDensityCalculatorCheckBox.Text = "Calculator"
         '
@@ -1584,6 +1597,7 @@ Partial Class Data1
         '
         Me.SChecktoCalculateprandtlnumberCheckBox.AutoSize = True
         Me.SChecktoCalculateprandtlnumberCheckBox.Location = New System.Drawing.Point(737, 177)
+        Me.SChecktoCalculateprandtlnumberCheckBox.Size = New System.Drawing.Size(73, 17)
         Me.SChecktoCalculateprandtlnumberCheckBox.Name = "SChecktoCalculateprandtlnumberCheckBox"
         Me.SChecktoCalculateprandtlnumberCheckBox.Text = "Calculate"
         '
@@ -1725,6 +1739,7 @@ Partial Class Data1
         '
         Me.AmendDutyCheckBox.AutoSize = True
         Me.AmendDutyCheckBox.Location = New System.Drawing.Point(10, 20)
+        Me.AmendDutyCheckBox.Size = New System.Drawing.Size(141, 17)
         Me.AmendDutyCheckBox.Name = "AmendDutyCheckBox"
         Me.AmendDutyCheckBox.Text = "Amend the heat duty"
         '
@@ -1850,6 +1865,7 @@ Partial Class Data1
         '
         Me.TubepitchCheckBox.AutoSize = True
         Me.TubepitchCheckBox.Location = New System.Drawing.Point(408, 128)
+        Me.TubepitchCheckBox.Size = New System.Drawing.Size(134, 17)
         Me.TubepitchCheckBox.Name = "TubepitchCheckBox"
         Me.TubepitchCheckBox.Text = "Recommend a pitch"
         '
@@ -1939,6 +1955,7 @@ Partial Class Data1
         '
         Me.TubelengthCheckBox.AutoSize = True
         Me.TubelengthCheckBox.Location = New System.Drawing.Point(408, 236)
+        Me.TubelengthCheckBox.Size = New System.Drawing.Size(73, 17)
         Me.TubelengthCheckBox.Name = "TubelengthCheckBox"
         Me.TubelengthCheckBox.Text = "Calculate"
         '
@@ -1966,6 +1983,7 @@ Partial Class Data1
         '
         Me.numberoftubesCheckBox.AutoSize = True
         Me.numberoftubesCheckBox.Location = New System.Drawing.Point(408, 263)
+        Me.numberoftubesCheckBox.Size = New System.Drawing.Size(73, 17)
         Me.numberoftubesCheckBox.Name = "numberoftubesCheckBox"
         Me.numberoftubesCheckBox.Text = "Calculate"
         '
@@ -2060,6 +2078,7 @@ Partial Class Data1
         '
         Me.TubearrangementsquareRadioButton.AutoSize = True
         Me.TubearrangementsquareRadioButton.Location = New System.Drawing.Point(10, 20)
+        Me.TubearrangementsquareRadioButton.Size = New System.Drawing.Size(92, 17)
         Me.TubearrangementsquareRadioButton.Name = "TubearrangementsquareRadioButton"
         Me.TubearrangementsquareRadioButton.Text = "Square pitch"
         '
@@ -2067,6 +2086,7 @@ Partial Class Data1
         '
         Me.TubearrangementtriangularRadioButton.AutoSize = True
         Me.TubearrangementtriangularRadioButton.Location = New System.Drawing.Point(10, 47)
+        Me.TubearrangementtriangularRadioButton.Size = New System.Drawing.Size(109, 17)
         Me.TubearrangementtriangularRadioButton.Name = "TubearrangementtriangularRadioButton"
         Me.TubearrangementtriangularRadioButton.Text = "Triangular pitch"
         '
@@ -2099,33 +2119,16 @@ Partial Class Data1
         '
         'RecommendationLabel
         '
-        Me.RecommendationLabel.Location = New System.Drawing.Point(10, 23)
+        Me.RecommendationLabel.Location = New System.Drawing.Point(10, 362)
         Me.RecommendationLabel.Name = "RecommendationLabel"
-        Me.RecommendationLabel.Size = New System.Drawing.Size(900, 18)
+        Me.RecommendationLabel.Size = New System.Drawing.Size(955, 18)
         Me.RecommendationLabel.Text = ""
-        '
-        'GroupBox
-        '
-        Me.GroupBox.Controls.Add(Me.RecommendationLabel)
-        Me.GroupBox.Controls.Add(Me.TkernRadioButton)
-        Me.GroupBox.Controls.Add(Me.TGnielinskRadioButton)
-        Me.GroupBox.Controls.Add(Me.TenternusseltnumberRadioButton)
-        Me.GroupBox.Controls.Add(Me.TenternusseltnumberTextBox)
-        Me.GroupBox.Controls.Add(Me.Label73)
-        Me.GroupBox.Controls.Add(Me.EnterHeatTransferCoefficientRadioButton)
-        Me.GroupBox.Controls.Add(Me.TubeHeatTransferCoeTextBox)
-        Me.GroupBox.Controls.Add(Me.HeatTransferCoeUnitLabel)
-        Me.GroupBox.Controls.Add(Me.Label74)
-        Me.GroupBox.Controls.Add(Me.Label16)
-        Me.GroupBox.Location = New System.Drawing.Point(495, 5)
-        Me.GroupBox.Name = "GroupBox"
-        Me.GroupBox.Size = New System.Drawing.Size(470, 160)
-        Me.GroupBox.Text = "Tube side coefficient"
         '
         'SmostinskisCorrelationRadioButton
         '
         Me.SmostinskisCorrelationRadioButton.AutoSize = True
         Me.SmostinskisCorrelationRadioButton.Location = New System.Drawing.Point(10, 20)
+        Me.SmostinskisCorrelationRadioButton.Size = New System.Drawing.Size(137, 17)
         Me.SmostinskisCorrelationRadioButton.Name = "SmostinskisCorrelationRadioButton"
         Me.SmostinskisCorrelationRadioButton.Text = "Mostinski correlation"
         '
@@ -2133,6 +2136,7 @@ Partial Class Data1
         '
         Me.SborishanskiCorrelationRadioButton.AutoSize = True
         Me.SborishanskiCorrelationRadioButton.Location = New System.Drawing.Point(10, 47)
+        Me.SborishanskiCorrelationRadioButton.Size = New System.Drawing.Size(151, 17)
         Me.SborishanskiCorrelationRadioButton.Name = "SborishanskiCorrelationRadioButton"
         Me.SborishanskiCorrelationRadioButton.Text = "Borishanski correlation"
         '
@@ -2140,6 +2144,7 @@ Partial Class Data1
         '
         Me.CooperCorrelationRadioButton.AutoSize = True
         Me.CooperCorrelationRadioButton.Location = New System.Drawing.Point(10, 74)
+        Me.CooperCorrelationRadioButton.Size = New System.Drawing.Size(127, 17)
         Me.CooperCorrelationRadioButton.Name = "CooperCorrelationRadioButton"
         Me.CooperCorrelationRadioButton.Text = "Cooper correlation"
         '
@@ -2147,6 +2152,7 @@ Partial Class Data1
         '
         Me.ForsterZuberRadioButton.AutoSize = True
         Me.ForsterZuberRadioButton.Location = New System.Drawing.Point(10, 101)
+        Me.ForsterZuberRadioButton.Size = New System.Drawing.Size(164, 17)
         Me.ForsterZuberRadioButton.Name = "ForsterZuberRadioButton"
         Me.ForsterZuberRadioButton.Text = "Forster-Zuber correlation"
         Me.ForsterZuberRadioButton.Enabled = False
@@ -2155,6 +2161,7 @@ Partial Class Data1
         '
         Me.ShellEnterHTCRadioButton.AutoSize = True
         Me.ShellEnterHTCRadioButton.Location = New System.Drawing.Point(10, 128)
+        Me.ShellEnterHTCRadioButton.Size = New System.Drawing.Size(117, 17)
         Me.ShellEnterHTCRadioButton.Name = "ShellEnterHTCRadioButton"
         Me.ShellEnterHTCRadioButton.Text = "Enter coefficient:"
         '
@@ -2177,6 +2184,7 @@ Partial Class Data1
         '
         Me.SchecifRefrigerantCheckBox.AutoSize = True
         Me.SchecifRefrigerantCheckBox.Location = New System.Drawing.Point(10, 155)
+        Me.SchecifRefrigerantCheckBox.Size = New System.Drawing.Size(198, 17)
         Me.SchecifRefrigerantCheckBox.Name = "SchecifRefrigerantCheckBox"
         Me.SchecifRefrigerantCheckBox.Text = "The component is a refrigerant"
         Me.SchecifRefrigerantCheckBox.Enabled = False
@@ -2200,6 +2208,7 @@ Partial Class Data1
         '
         Me.PalenSmallModifiedZuberCorrelationRadioButton.AutoSize = True
         Me.PalenSmallModifiedZuberCorrelationRadioButton.Location = New System.Drawing.Point(10, 20)
+        Me.PalenSmallModifiedZuberCorrelationRadioButton.Size = New System.Drawing.Size(178, 17)
         Me.PalenSmallModifiedZuberCorrelationRadioButton.Name = "PalenSmallModifiedZuberCorrelationRadioButton"
         Me.PalenSmallModifiedZuberCorrelationRadioButton.Text = "Palen-Small modified Zuber"
         '
@@ -2207,6 +2216,7 @@ Partial Class Data1
         '
         Me.ZuberRadioButton.AutoSize = True
         Me.ZuberRadioButton.Location = New System.Drawing.Point(10, 47)
+        Me.ZuberRadioButton.Size = New System.Drawing.Size(55, 17)
         Me.ZuberRadioButton.Name = "ZuberRadioButton"
         Me.ZuberRadioButton.Text = "Zuber"
         '
@@ -2214,6 +2224,7 @@ Partial Class Data1
         '
         Me.MostinskiRadioButton.AutoSize = True
         Me.MostinskiRadioButton.Location = New System.Drawing.Point(10, 74)
+        Me.MostinskiRadioButton.Size = New System.Drawing.Size(72, 17)
         Me.MostinskiRadioButton.Name = "MostinskiRadioButton"
         Me.MostinskiRadioButton.Text = "Mostinski"
         '
@@ -2231,6 +2242,7 @@ Partial Class Data1
         '
         Me.TkernRadioButton.AutoSize = True
         Me.TkernRadioButton.Location = New System.Drawing.Point(10, 20)
+        Me.TkernRadioButton.Size = New System.Drawing.Size(47, 17)
         Me.TkernRadioButton.Name = "TkernRadioButton"
         Me.TkernRadioButton.Text = "Kern"
         '
@@ -2238,6 +2250,7 @@ Partial Class Data1
         '
         Me.TGnielinskRadioButton.AutoSize = True
         Me.TGnielinskRadioButton.Location = New System.Drawing.Point(10, 47)
+        Me.TGnielinskRadioButton.Size = New System.Drawing.Size(75, 17)
         Me.TGnielinskRadioButton.Name = "TGnielinskRadioButton"
         Me.TGnielinskRadioButton.Text = "Gnielinski"
         '
@@ -2245,6 +2258,7 @@ Partial Class Data1
         '
         Me.TenternusseltnumberRadioButton.AutoSize = True
         Me.TenternusseltnumberRadioButton.Location = New System.Drawing.Point(10, 74)
+        Me.TenternusseltnumberRadioButton.Size = New System.Drawing.Size(148, 17)
         Me.TenternusseltnumberRadioButton.Name = "TenternusseltnumberRadioButton"
         Me.TenternusseltnumberRadioButton.Text = "Enter Nusselt number:"
         '
@@ -2266,6 +2280,7 @@ Partial Class Data1
         '
         Me.EnterHeatTransferCoefficientRadioButton.AutoSize = True
         Me.EnterHeatTransferCoefficientRadioButton.Location = New System.Drawing.Point(10, 101)
+        Me.EnterHeatTransferCoefficientRadioButton.Size = New System.Drawing.Size(117, 17)
         Me.EnterHeatTransferCoefficientRadioButton.Name = "EnterHeatTransferCoefficientRadioButton"
         Me.EnterHeatTransferCoefficientRadioButton.Text = "Enter coefficient:"
         '
@@ -2302,7 +2317,6 @@ Partial Class Data1
         '
         'GroupBox
         '
-        Me.GroupBox.Controls.Add(Me.RecommendationLabel)
         Me.GroupBox.Controls.Add(Me.TkernRadioButton)
         Me.GroupBox.Controls.Add(Me.TGnielinskRadioButton)
         Me.GroupBox.Controls.Add(Me.TenternusseltnumberRadioButton)
@@ -2322,6 +2336,7 @@ Partial Class Data1
         '
         Me.AdditionalInfoCheckBox.AutoSize = True
         Me.AdditionalInfoCheckBox.Location = New System.Drawing.Point(10, 20)
+        Me.AdditionalInfoCheckBox.Size = New System.Drawing.Size(179, 17)
         Me.AdditionalInfoCheckBox.Name = "AdditionalInfoCheckBox"
         Me.AdditionalInfoCheckBox.Text = "Enter additional information"
         '
@@ -2352,6 +2367,7 @@ Partial Class Data1
         '
         Me.EstimateTwCheckBox.AutoSize = True
         Me.EstimateTwCheckBox.Location = New System.Drawing.Point(368, 47)
+        Me.EstimateTwCheckBox.Size = New System.Drawing.Size(70, 17)
         Me.EstimateTwCheckBox.Name = "EstimateTwCheckBox"
         Me.EstimateTwCheckBox.Text = "Estimate"
         Me.EstimateTwCheckBox.Enabled = False
@@ -2668,6 +2684,7 @@ Partial Class Data1
         '
         Me.InstalledCheckBox.AutoSize = True
         Me.InstalledCheckBox.Location = New System.Drawing.Point(10, 20)
+        Me.InstalledCheckBox.Size = New System.Drawing.Size(143, 17)
         Me.InstalledCheckBox.Name = "InstalledCheckBox"
         Me.InstalledCheckBox.Text = "Vertical weir installed"
         '
@@ -2881,7 +2898,7 @@ Partial Class Data1
         Me.TabP7.Controls.Add(Me.GroupBox11)
         Me.TabP7.Controls.Add(Me.SquareArrPictureBox)
         Me.TabP7.Controls.Add(Me.TriangularArrPictureBox)
-        Me.TabP7.Controls.Add(Me.GroupBox)
+        Me.TabP7.Controls.Add(Me.RecommendationLabel)
         Me.TabP7.Location = New System.Drawing.Point(4, 22)
         Me.TabP7.Name = "TabP7"
         Me.TabP7.Size = New System.Drawing.Size(982, 494)

@@ -23,56 +23,50 @@ Public Class Mainform
             'JUST CHECKING'
 
             If Calc2.Visible = True Then Calc2.Close()
-            If Data1.Visible = True Then Data1.Close()
+            Data1.Dispose()
             If errorForm.Visible = True Then errorForm.Close()
             If Summary.Visible = True Then Summary.Close()
 
             ' The same selection logic as ExampleComboBox_SelectedIndexChanged. Keep the two in
             ' step, including the fallback to example 1 for unmatched or empty text.
             If ExampleComboBox.Text = "Demo Example 1 - SI Units" Then
+                SIUnits = True
+                USUnits = False
+                DegreesC = True
                 FileisLoading = True
                 demoexample1()
-
+            ElseIf ExampleComboBox.Text = "Demo Example 2 - SI Units" Then
                 SIUnits = True
                 USUnits = False
                 DegreesC = True
-            ElseIf ExampleComboBox.Text = "Demo Example 2 - SI Units" Then
                 FileisLoading = True
                 demoexample2()
-
-                SIUnits = True
-                USUnits = False
-                DegreesC = True
             ElseIf ExampleComboBox.Text = "Demo Example 3 - US Units" Then
+                SIUnits = False
+                USUnits = True
+                DegreesC = False
                 FileisLoading = True
                 demoexample3()
 
+            ElseIf ExampleComboBox.Text = "Demo Example 4 - US Units" Then
                 SIUnits = False
                 USUnits = True
                 DegreesC = False
-
-            ElseIf ExampleComboBox.Text = "Demo Example 4 - US Units" Then
                 FileisLoading = True
                 demoexample4()
 
-                SIUnits = False
-                USUnits = True
-                DegreesC = False
-
             ElseIf ExampleComboBox.Text = "Demo Example 5 - SI Units" Then
+                SIUnits = True
+                USUnits = False
+                DegreesC = True
                 FileisLoading = True
                 demoexample5()
-
+            Else
                 SIUnits = True
                 USUnits = False
                 DegreesC = True
-            Else
                 FileisLoading = True
                 demoexample1()
-
-                SIUnits = True
-                USUnits = False
-                DegreesC = True
             End If
 
 
@@ -351,7 +345,7 @@ Public Class Mainform
         End Try
     End Sub
 
-    Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel2.LinkClicked
         Try
             System.Diagnostics.Process.Start("www.vendorportal.example")
         Catch ex As Exception
@@ -704,60 +698,52 @@ Public Class Mainform
         'JUST CHECKING'
 
         If Calc2.Visible = True Then Calc2.Close()
-        If Data1.Visible = True Then Data1.Close()
+        Data1.Dispose()
         If errorForm.Visible = True Then errorForm.Close()
         If Summary.Visible = True Then Summary.Close()
 
         ' The match is on the exact item text from the designer. Renaming an item without changing
         ' these strings sends it to the Else branch, which loads example 1.
         If ExampleComboBox.Text = "Demo Example 1 - SI Units" Then
-            ' The flag is raised before the loader runs, so it is already in force while the
+            ' The flags are raised before the loader runs, so they are already in force while the
             ' example is written.
+            SIUnits = True
+            USUnits = False
+            DegreesC = True
             FileisLoading = True
             demoexample1()
-
-            ' The unit flags are assigned after the loader returns, so these values are the ones
-            ' left in place.
+        ElseIf ExampleComboBox.Text = "Demo Example 2 - SI Units" Then
             SIUnits = True
             USUnits = False
             DegreesC = True
-        ElseIf ExampleComboBox.Text = "Demo Example 2 - SI Units" Then
             FileisLoading = True
             demoexample2()
-
-            SIUnits = True
-            USUnits = False
-            DegreesC = True
         ElseIf ExampleComboBox.Text = "Demo Example 3 - US Units" Then
+            SIUnits = False
+            USUnits = True
+            DegreesC = False
             FileisLoading = True
             demoexample3()
 
+        ElseIf ExampleComboBox.Text = "Demo Example 4 - US Units" Then
             SIUnits = False
             USUnits = True
             DegreesC = False
-
-        ElseIf ExampleComboBox.Text = "Demo Example 4 - US Units" Then
             FileisLoading = True
             demoexample4()
 
-            SIUnits = False
-            USUnits = True
-            DegreesC = False
-
         ElseIf ExampleComboBox.Text = "Demo Example 5 - SI Units" Then
+            SIUnits = True
+            USUnits = False
+            DegreesC = True
             FileisLoading = True
             demoexample5()
-
+        Else
             SIUnits = True
             USUnits = False
             DegreesC = True
-        Else
             FileisLoading = True
             demoexample1()
-
-            SIUnits = True
-            USUnits = False
-            DegreesC = True
         End If
 
 

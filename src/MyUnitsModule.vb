@@ -106,6 +106,7 @@ Module MyUnitsModule
         Data1.SthermalconductivityunitLabel.Text = ThermalConductivityUnit
         Data1.SviscocityunitLabel.Text = ViscosityUnit
         Data1.SliquiddensityunitLabel.Text = DensityUnit
+        Data1.Label29.Text = DensityUnit
         Data1.SfoulingfactorunitLabel.Text = FoulingFactorUnit
         Data1.SsurfacetensionunitLabel.Text = SurfaceTensionUnit
         Data1.SenthalpyofliquidatLabel.Text = Specificenthalpyunit

@@ -35,6 +35,7 @@ Partial Class SaveForm
         '
         Me.Label1.AutoSize = True
         Me.Label1.Location = New System.Drawing.Point(12, 9)
+        Me.Label1.Size = New System.Drawing.Size(87, 13)
         Me.Label1.Name = "Label1"
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "List of Projects"
@@ -51,6 +52,7 @@ Partial Class SaveForm
         '
         Me.Label2.AutoSize = True
         Me.Label2.Location = New System.Drawing.Point(12, 200)
+        Me.Label2.Size = New System.Drawing.Size(79, 13)
         Me.Label2.Name = "Label2"
         Me.Label2.TabIndex = 2
         Me.Label2.Text = "Project name"
@@ -86,6 +88,7 @@ Partial Class SaveForm
         Me.DemoLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DemoLabel.ForeColor = System.Drawing.Color.Red
         Me.DemoLabel.Location = New System.Drawing.Point(12, 292)
+        Me.DemoLabel.Size = New System.Drawing.Size(84, 13)
         Me.DemoLabel.Name = "DemoLabel"
         Me.DemoLabel.TabIndex = 6
         Me.DemoLabel.Text = "Demo Version"

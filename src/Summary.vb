@@ -656,7 +656,7 @@ Public Class Summary
     Private Sub CopyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyButton.Click
         On Error Resume Next
         Clipboard.Clear()
-        SummaryRichTextBox.SelectAll()
+        SummaryRichTextBox.Select(0, SummaryRichTextBox.TextLength)
         SummaryRichTextBox.Copy()
         MsgBox("Text has been copied to clipboard!", MsgBoxStyle.Information)
     End Sub

@@ -44,6 +44,7 @@ Partial Class UnitConverter
         '
         Me.Label1.AutoSize = True
         Me.Label1.Location = New System.Drawing.Point(12, 15)
+        Me.Label1.Size = New System.Drawing.Size(56, 13)
         Me.Label1.Name = "Label1"
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "Quantity:"
@@ -60,6 +61,7 @@ Partial Class UnitConverter
         '
         Me.Label2.AutoSize = True
         Me.Label2.Location = New System.Drawing.Point(12, 50)
+        Me.Label2.Size = New System.Drawing.Size(37, 13)
         Me.Label2.Name = "Label2"
         Me.Label2.TabIndex = 2
         Me.Label2.Text = "From:"
@@ -83,6 +85,7 @@ Partial Class UnitConverter
         '
         Me.Label3.AutoSize = True
         Me.Label3.Location = New System.Drawing.Point(12, 84)
+        Me.Label3.Size = New System.Drawing.Size(21, 13)
         Me.Label3.Name = "Label3"
         Me.Label3.TabIndex = 5
         Me.Label3.Text = "To:"
@@ -122,6 +125,7 @@ Partial Class UnitConverter
         Me.MixedRadioButton.AutoSize = True
         Me.MixedRadioButton.Checked = True
         Me.MixedRadioButton.Location = New System.Drawing.Point(10, 20)
+        Me.MixedRadioButton.Size = New System.Drawing.Size(54, 17)
         Me.MixedRadioButton.Name = "MixedRadioButton"
         Me.MixedRadioButton.TabIndex = 0
         Me.MixedRadioButton.TabStop = True
@@ -131,6 +135,7 @@ Partial Class UnitConverter
         '
         Me.ScientificRadioButton.AutoSize = True
         Me.ScientificRadioButton.Location = New System.Drawing.Point(110, 20)
+        Me.ScientificRadioButton.Size = New System.Drawing.Size(71, 17)
         Me.ScientificRadioButton.Name = "ScientificRadioButton"
         Me.ScientificRadioButton.TabIndex = 1
         Me.ScientificRadioButton.Text = "Scientific"
@@ -139,6 +144,7 @@ Partial Class UnitConverter
         '
         Me.FixedRadioButton.AutoSize = True
         Me.FixedRadioButton.Location = New System.Drawing.Point(220, 20)
+        Me.FixedRadioButton.Size = New System.Drawing.Size(51, 17)
         Me.FixedRadioButton.Name = "FixedRadioButton"
         Me.FixedRadioButton.TabIndex = 2
         Me.FixedRadioButton.Text = "Fixed"
@@ -147,6 +153,7 @@ Partial Class UnitConverter
         '
         Me.Label4.AutoSize = True
         Me.Label4.Location = New System.Drawing.Point(10, 48)
+        Me.Label4.Size = New System.Drawing.Size(101, 13)
         Me.Label4.Name = "Label4"
         Me.Label4.TabIndex = 3
         Me.Label4.Text = "Decimals (Fixed):"

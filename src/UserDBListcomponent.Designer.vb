@@ -33,6 +33,7 @@ Partial Class UserDBListcomponent
         '
         Me.Label1.AutoSize = True
         Me.Label1.Location = New System.Drawing.Point(12, 9)
+        Me.Label1.Size = New System.Drawing.Size(105, 13)
         Me.Label1.Name = "Label1"
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "User Components"

@@ -33,6 +33,7 @@ Partial Class measurementunits
         '
         Me.SIRadioButton.AutoSize = True
         Me.SIRadioButton.Location = New System.Drawing.Point(20, 20)
+        Me.SIRadioButton.Size = New System.Drawing.Size(63, 17)
         Me.SIRadioButton.Name = "SIRadioButton"
         Me.SIRadioButton.TabIndex = 0
         Me.SIRadioButton.Text = "SI Units"
@@ -41,6 +42,7 @@ Partial Class measurementunits
         '
         Me.USRadioButton.AutoSize = True
         Me.USRadioButton.Location = New System.Drawing.Point(20, 80)
+        Me.USRadioButton.Size = New System.Drawing.Size(120, 17)
         Me.USRadioButton.Name = "USRadioButton"
         Me.USRadioButton.TabIndex = 3
         Me.USRadioButton.Text = "English (US) Units"
@@ -49,6 +51,7 @@ Partial Class measurementunits
         '
         Me.Label1.AutoSize = True
         Me.Label1.Location = New System.Drawing.Point(40, 50)
+        Me.Label1.Size = New System.Drawing.Size(81, 13)
         Me.Label1.Name = "Label1"
         Me.Label1.TabIndex = 1
         Me.Label1.Text = "Temperature:"

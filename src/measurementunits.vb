@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class measurementunits
 
-    Private Sub measurementunits_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub measurementunits_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         SIRadioButton.Checked = SIUnits
         USRadioButton.Checked = USUnits
     End Sub

@@ -105,6 +105,7 @@ Partial Class xml_importer
         '
         Me.SIRadioButton.AutoSize = True
         Me.SIRadioButton.Location = New System.Drawing.Point(750, 14)
+        Me.SIRadioButton.Size = New System.Drawing.Size(63, 17)
         Me.SIRadioButton.Name = "SIRadioButton"
         Me.SIRadioButton.TabIndex = 2
         Me.SIRadioButton.Text = "SI Units"
@@ -113,6 +114,7 @@ Partial Class xml_importer
         '
         Me.USRadioButton.AutoSize = True
         Me.USRadioButton.Location = New System.Drawing.Point(830, 14)
+        Me.USRadioButton.Size = New System.Drawing.Size(68, 17)
         Me.USRadioButton.Name = "USRadioButton"
         Me.USRadioButton.TabIndex = 3
         Me.USRadioButton.Text = "US Units"
@@ -121,6 +123,7 @@ Partial Class xml_importer
         '
         Me.ComponentLabel.AutoSize = True
         Me.ComponentLabel.Location = New System.Drawing.Point(12, 48)
+        Me.ComponentLabel.Size = New System.Drawing.Size(69, 13)
         Me.ComponentLabel.Name = "ComponentLabel"
         Me.ComponentLabel.TabIndex = 4
         Me.ComponentLabel.Text = "Component"
@@ -137,6 +140,7 @@ Partial Class xml_importer
         '
         Me.MolWtLabel.AutoSize = True
         Me.MolWtLabel.Location = New System.Drawing.Point(172, 48)
+        Me.MolWtLabel.Size = New System.Drawing.Size(99, 13)
         Me.MolWtLabel.Name = "MolWtLabel"
         Me.MolWtLabel.TabIndex = 6
         Me.MolWtLabel.Text = "Molecular weight"
@@ -145,6 +149,7 @@ Partial Class xml_importer
         '
         Me.MolWtUnitLabel.AutoSize = True
         Me.MolWtUnitLabel.Location = New System.Drawing.Point(172, 66)
+        Me.MolWtUnitLabel.Size = New System.Drawing.Size(121, 13)
         Me.MolWtUnitLabel.Name = "MolWtUnitLabel"
         Me.MolWtUnitLabel.TabIndex = 7
         Me.MolWtUnitLabel.Text = "-"
@@ -161,6 +166,7 @@ Partial Class xml_importer
         '
         Me.DenLLabel.AutoSize = True
         Me.DenLLabel.Location = New System.Drawing.Point(297, 48)
+        Me.DenLLabel.Size = New System.Drawing.Size(82, 13)
         Me.DenLLabel.Name = "DenLLabel"
         Me.DenLLabel.TabIndex = 9
         Me.DenLLabel.Text = "Liquid density"
@@ -169,6 +175,7 @@ Partial Class xml_importer
         '
         Me.DenLUnitLabel.AutoSize = True
         Me.DenLUnitLabel.Location = New System.Drawing.Point(297, 66)
+        Me.DenLUnitLabel.Size = New System.Drawing.Size(121, 13)
         Me.DenLUnitLabel.Name = "DenLUnitLabel"
         Me.DenLUnitLabel.TabIndex = 10
         Me.DenLUnitLabel.Text = "-"
@@ -185,6 +192,7 @@ Partial Class xml_importer
         '
         Me.CpLabel.AutoSize = True
         Me.CpLabel.Location = New System.Drawing.Point(422, 48)
+        Me.CpLabel.Size = New System.Drawing.Size(81, 13)
         Me.CpLabel.Name = "CpLabel"
         Me.CpLabel.TabIndex = 12
         Me.CpLabel.Text = "Heat capacity"
@@ -193,6 +201,7 @@ Partial Class xml_importer
         '
         Me.cpunitLabel.AutoSize = True
         Me.cpunitLabel.Location = New System.Drawing.Point(422, 66)
+        Me.cpunitLabel.Size = New System.Drawing.Size(121, 13)
         Me.cpunitLabel.Name = "cpunitLabel"
         Me.cpunitLabel.TabIndex = 13
         Me.cpunitLabel.Text = "-"
@@ -209,6 +218,7 @@ Partial Class xml_importer
         '
         Me.ViscLLabel.AutoSize = True
         Me.ViscLLabel.Location = New System.Drawing.Point(547, 48)
+        Me.ViscLLabel.Size = New System.Drawing.Size(90, 13)
         Me.ViscLLabel.Name = "ViscLLabel"
         Me.ViscLLabel.TabIndex = 15
         Me.ViscLLabel.Text = "Liquid viscosity"
@@ -217,6 +227,7 @@ Partial Class xml_importer
         '
         Me.ViscLUnitLabel.AutoSize = True
         Me.ViscLUnitLabel.Location = New System.Drawing.Point(547, 66)
+        Me.ViscLUnitLabel.Size = New System.Drawing.Size(121, 13)
         Me.ViscLUnitLabel.Name = "ViscLUnitLabel"
         Me.ViscLUnitLabel.TabIndex = 16
         Me.ViscLUnitLabel.Text = "-"
@@ -233,6 +244,7 @@ Partial Class xml_importer
         '
         Me.KLabel.AutoSize = True
         Me.KLabel.Location = New System.Drawing.Point(672, 48)
+        Me.KLabel.Size = New System.Drawing.Size(120, 13)
         Me.KLabel.Name = "KLabel"
         Me.KLabel.TabIndex = 18
         Me.KLabel.Text = "Liquid thermal cond."
@@ -241,6 +253,7 @@ Partial Class xml_importer
         '
         Me.KUnitLabel.AutoSize = True
         Me.KUnitLabel.Location = New System.Drawing.Point(672, 66)
+        Me.KUnitLabel.Size = New System.Drawing.Size(121, 13)
         Me.KUnitLabel.Name = "KUnitLabel"
         Me.KUnitLabel.TabIndex = 19
         Me.KUnitLabel.Text = "-"
@@ -257,6 +270,7 @@ Partial Class xml_importer
         '
         Me.ViscVLabel.AutoSize = True
         Me.ViscVLabel.Location = New System.Drawing.Point(797, 48)
+        Me.ViscVLabel.Size = New System.Drawing.Size(98, 13)
         Me.ViscVLabel.Name = "ViscVLabel"
         Me.ViscVLabel.TabIndex = 21
         Me.ViscVLabel.Text = "Vapour viscosity"
@@ -265,6 +279,7 @@ Partial Class xml_importer
         '
         Me.ViscVUnitLabel.AutoSize = True
         Me.ViscVUnitLabel.Location = New System.Drawing.Point(797, 66)
+        Me.ViscVUnitLabel.Size = New System.Drawing.Size(200, 13)
         Me.ViscVUnitLabel.Name = "ViscVUnitLabel"
         Me.ViscVUnitLabel.TabIndex = 22
         Me.ViscVUnitLabel.Text = "-"
@@ -281,6 +296,7 @@ Partial Class xml_importer
         '
         Me.STLabel.AutoSize = True
         Me.STLabel.Location = New System.Drawing.Point(172, 188)
+        Me.STLabel.Size = New System.Drawing.Size(92, 13)
         Me.STLabel.Name = "STLabel"
         Me.STLabel.TabIndex = 24
         Me.STLabel.Text = "Surface tension"
@@ -289,6 +305,7 @@ Partial Class xml_importer
         '
         Me.STUnitLabel.AutoSize = True
         Me.STUnitLabel.Location = New System.Drawing.Point(172, 206)
+        Me.STUnitLabel.Size = New System.Drawing.Size(121, 13)
         Me.STUnitLabel.Name = "STUnitLabel"
         Me.STUnitLabel.TabIndex = 25
         Me.STUnitLabel.Text = "-"
@@ -305,6 +322,7 @@ Partial Class xml_importer
         '
         Me.GCpLabel.AutoSize = True
         Me.GCpLabel.Location = New System.Drawing.Point(297, 188)
+        Me.GCpLabel.Size = New System.Drawing.Size(121, 13)
         Me.GCpLabel.Name = "GCpLabel"
         Me.GCpLabel.TabIndex = 27
         Me.GCpLabel.Text = "Ideal gas heat capacity"
@@ -313,6 +331,7 @@ Partial Class xml_importer
         '
         Me.GCpUnitLabel.AutoSize = True
         Me.GCpUnitLabel.Location = New System.Drawing.Point(297, 206)
+        Me.GCpUnitLabel.Size = New System.Drawing.Size(121, 13)
         Me.GCpUnitLabel.Name = "GCpUnitLabel"
         Me.GCpUnitLabel.TabIndex = 28
         Me.GCpUnitLabel.Text = "-"
@@ -329,6 +348,7 @@ Partial Class xml_importer
         '
         Me.KvLabel.AutoSize = True
         Me.KvLabel.Location = New System.Drawing.Point(422, 188)
+        Me.KvLabel.Size = New System.Drawing.Size(121, 13)
         Me.KvLabel.Name = "KvLabel"
         Me.KvLabel.TabIndex = 30
         Me.KvLabel.Text = "Vapour thermal cond."
@@ -337,6 +357,7 @@ Partial Class xml_importer
         '
         Me.KvUnitLabel.AutoSize = True
         Me.KvUnitLabel.Location = New System.Drawing.Point(422, 206)
+        Me.KvUnitLabel.Size = New System.Drawing.Size(121, 13)
         Me.KvUnitLabel.Name = "KvUnitLabel"
         Me.KvUnitLabel.TabIndex = 31
         Me.KvUnitLabel.Text = "-"
@@ -353,6 +374,7 @@ Partial Class xml_importer
         '
         Me.HvLabel.AutoSize = True
         Me.HvLabel.Location = New System.Drawing.Point(547, 188)
+        Me.HvLabel.Size = New System.Drawing.Size(119, 13)
         Me.HvLabel.Name = "HvLabel"
         Me.HvLabel.TabIndex = 33
         Me.HvLabel.Text = "Heat of vaporization"
@@ -361,6 +383,7 @@ Partial Class xml_importer
         '
         Me.HvUnitLabel.AutoSize = True
         Me.HvUnitLabel.Location = New System.Drawing.Point(547, 206)
+        Me.HvUnitLabel.Size = New System.Drawing.Size(121, 13)
         Me.HvUnitLabel.Name = "HvUnitLabel"
         Me.HvUnitLabel.TabIndex = 34
         Me.HvUnitLabel.Text = "-"
@@ -377,6 +400,7 @@ Partial Class xml_importer
         '
         Me.PcLabel.AutoSize = True
         Me.PcLabel.Location = New System.Drawing.Point(672, 188)
+        Me.PcLabel.Size = New System.Drawing.Size(97, 13)
         Me.PcLabel.Name = "PcLabel"
         Me.PcLabel.TabIndex = 36
         Me.PcLabel.Text = "Critical pressure"
@@ -385,6 +409,7 @@ Partial Class xml_importer
         '
         Me.PcUnitLabel.AutoSize = True
         Me.PcUnitLabel.Location = New System.Drawing.Point(672, 206)
+        Me.PcUnitLabel.Size = New System.Drawing.Size(121, 13)
         Me.PcUnitLabel.Name = "PcUnitLabel"
         Me.PcUnitLabel.TabIndex = 37
         Me.PcUnitLabel.Text = "-"
@@ -401,6 +426,7 @@ Partial Class xml_importer
         '
         Me.TcLabel.AutoSize = True
         Me.TcLabel.Location = New System.Drawing.Point(797, 188)
+        Me.TcLabel.Size = New System.Drawing.Size(118, 13)
         Me.TcLabel.Name = "TcLabel"
         Me.TcLabel.TabIndex = 39
         Me.TcLabel.Text = "Critical temperature"
@@ -409,6 +435,7 @@ Partial Class xml_importer
         '
         Me.TcUnitLabel.AutoSize = True
         Me.TcUnitLabel.Location = New System.Drawing.Point(797, 206)
+        Me.TcUnitLabel.Size = New System.Drawing.Size(200, 13)
         Me.TcUnitLabel.Name = "TcUnitLabel"
         Me.TcUnitLabel.TabIndex = 40
         Me.TcUnitLabel.Text = "-"
@@ -425,6 +452,7 @@ Partial Class xml_importer
         '
         Me.VcLabel.AutoSize = True
         Me.VcLabel.Location = New System.Drawing.Point(172, 328)
+        Me.VcLabel.Size = New System.Drawing.Size(89, 13)
         Me.VcLabel.Name = "VcLabel"
         Me.VcLabel.TabIndex = 42
         Me.VcLabel.Text = "Critical volume"
@@ -433,6 +461,7 @@ Partial Class xml_importer
         '
         Me.VcUnitLabel.AutoSize = True
         Me.VcUnitLabel.Location = New System.Drawing.Point(172, 346)
+        Me.VcUnitLabel.Size = New System.Drawing.Size(200, 13)
         Me.VcUnitLabel.Name = "VcUnitLabel"
         Me.VcUnitLabel.TabIndex = 43
         Me.VcUnitLabel.Text = "-"
@@ -449,6 +478,7 @@ Partial Class xml_importer
         '
         Me.KcLabel.AutoSize = True
         Me.KcLabel.Location = New System.Drawing.Point(297, 328)
+        Me.KcLabel.Size = New System.Drawing.Size(121, 13)
         Me.KcLabel.Name = "KcLabel"
         Me.KcLabel.TabIndex = 45
         Me.KcLabel.Text = "Compressibility factor"
@@ -465,6 +495,7 @@ Partial Class xml_importer
         '
         Me.AcLabel.AutoSize = True
         Me.AcLabel.Location = New System.Drawing.Point(422, 328)
+        Me.AcLabel.Size = New System.Drawing.Size(87, 13)
         Me.AcLabel.Name = "AcLabel"
         Me.AcLabel.TabIndex = 47
         Me.AcLabel.Text = "Acentric factor"
@@ -481,6 +512,7 @@ Partial Class xml_importer
         '
         Me.BpLabel.AutoSize = True
         Me.BpLabel.Location = New System.Drawing.Point(547, 328)
+        Me.BpLabel.Size = New System.Drawing.Size(74, 13)
         Me.BpLabel.Name = "BpLabel"
         Me.BpLabel.TabIndex = 49
         Me.BpLabel.Text = "Boiling point"
@@ -489,6 +521,7 @@ Partial Class xml_importer
         '
         Me.BpUnitLabel.AutoSize = True
         Me.BpUnitLabel.Location = New System.Drawing.Point(547, 346)
+        Me.BpUnitLabel.Size = New System.Drawing.Size(121, 13)
         Me.BpUnitLabel.Name = "BpUnitLabel"
         Me.BpUnitLabel.TabIndex = 50
         Me.BpUnitLabel.Text = "-"
@@ -505,6 +538,7 @@ Partial Class xml_importer
         '
         Me.MpLabel.AutoSize = True
         Me.MpLabel.Location = New System.Drawing.Point(672, 328)
+        Me.MpLabel.Size = New System.Drawing.Size(76, 13)
         Me.MpLabel.Name = "MpLabel"
         Me.MpLabel.TabIndex = 52
         Me.MpLabel.Text = "Melting point"
@@ -513,6 +547,7 @@ Partial Class xml_importer
         '
         Me.MpUnitLabel.AutoSize = True
         Me.MpUnitLabel.Location = New System.Drawing.Point(672, 346)
+        Me.MpUnitLabel.Size = New System.Drawing.Size(121, 13)
         Me.MpUnitLabel.Name = "MpUnitLabel"
         Me.MpUnitLabel.TabIndex = 53
         Me.MpUnitLabel.Text = "-"
@@ -529,6 +564,7 @@ Partial Class xml_importer
         '
         Me.VPLabel.AutoSize = True
         Me.VPLabel.Location = New System.Drawing.Point(797, 328)
+        Me.VPLabel.Size = New System.Drawing.Size(99, 13)
         Me.VPLabel.Name = "VPLabel"
         Me.VPLabel.TabIndex = 55
         Me.VPLabel.Text = "Vapour pressure"
@@ -537,6 +573,7 @@ Partial Class xml_importer
         '
         Me.VPUnitLabel.AutoSize = True
         Me.VPUnitLabel.Location = New System.Drawing.Point(797, 346)
+        Me.VPUnitLabel.Size = New System.Drawing.Size(200, 13)
         Me.VPUnitLabel.Name = "VPUnitLabel"
         Me.VPUnitLabel.TabIndex = 56
         Me.VPUnitLabel.Text = "-"

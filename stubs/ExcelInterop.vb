@@ -58,14 +58,14 @@ Namespace Global.Microsoft.Office.Interop.Excel
     Public Class Worksheet
         Friend ReadOnly Rows As New List(Of Object())
 
-        ''' <summary>One cell by its A1 address (e.g. "B4"); any other reference throws.</summary>
+        ''' <summary>One cell by its A1 address (e.g. "B4", rows from 1, columns A to XFD); any other reference throws.</summary>
         Public Function Range(ByVal Cell1 As Object) As Range
             Dim address As Match = Regex.Match(CStr(Cell1).Trim(), "^\$?([A-Za-z]{1,3})\$?([0-9]+)$")
-            If Not address.Success Then Throw New ArgumentException("Invalid cell reference: " & CStr(Cell1))
             Dim column As Integer = 0
             For Each letter As Char In address.Groups(1).Value.ToUpperInvariant()
                 column = column * 26 + (AscW(letter) - AscW("A"c) + 1)
             Next
+            If Not address.Success OrElse column > 16384 OrElse CLng(address.Groups(2).Value) < 1 Then Throw New ArgumentException("Invalid cell reference: " & CStr(Cell1))
             Dim rowIndex As Integer = CInt(address.Groups(2).Value) - 1
             Dim cellValue As Object = Nothing
             If rowIndex >= 0 AndAlso rowIndex < Rows.Count AndAlso column - 1 < Rows(rowIndex).Length Then

@@ -115,6 +115,11 @@ Public Class DatabaseTests
         Assert.Equal("Oil", import.TubeNameImportedValueTextBox.Text)
         Assert.Equal("0.89", import.tubeimportspecificgravityimportedvalueTextBox.Text)
 
+        import.SimportedinlettempcellrefTextBox.Text = "B0"
+        import.simportedinlettempTextBox.Text = "kept"
+        Press(import.importvaluesButton)
+        Assert.Equal("kept", import.simportedinlettempTextBox.Text)
+
         import.SheetnameTextBox.Text = "NoSuchSheet"
         import.simportedinlettempTextBox.Text = "kept"
         Press(import.importvaluesButton)

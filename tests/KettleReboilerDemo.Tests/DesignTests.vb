@@ -35,6 +35,18 @@ Public Class DesignTests
     End Sub
 
     <Fact>
+    Public Sub ExampleStartedAfterOneInOtherUnitsWorksOutItsOwnValues()
+        StartExample("Demo Example 2 - SI Units")
+        Assert.Equal("9.47E-01", Forms.Data1.TubesidespecificgravityTextBox.Text)
+
+        StartExample("Demo Example 3 - US Units")
+
+        Assert.Equal("8.90E-01", Forms.Data1.TubesidespecificgravityTextBox.Text)
+        Assert.Equal("263.85", Forms.Data1.TubesidePrandtlnumberTextBox.Text)
+        Assert.Equal("14.41", Forms.Data1.SprandtlnumberTextBox.Text)
+    End Sub
+
+    <Fact>
     Public Sub NextAndBackWalkAllNineTabs()
         StartExample("Demo Example 1 - SI Units")
         Dim data As Data1 = Forms.Data1

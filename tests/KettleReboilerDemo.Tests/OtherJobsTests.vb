@@ -28,16 +28,9 @@ Public Class OtherJobsTests
 
     <Fact>
     Public Sub CaseListCollectsCasesAndDeletesOne()
-        StartExample("Demo Example 1 - SI Units")
-        PressResults()
-        Forms.Mainform.CaseListCheckBox.Checked = False
-        Forms.Mainform.CaseListCheckBox.Checked = True
-        Forms.CasesForm.Show()
-        Forms.CasesForm.ClearButton.PerformClick()
-
+        Dim grid As DataGridView = EmptyCaseList()
         Answering(DialogResult.OK, Sub() Forms.Calc2.AddCaseButton.PerformClick())
 
-        Dim grid As DataGridView = Forms.CasesForm.DataGridView1
         Assert.Equal(2, grid.ColumnCount)
         Assert.Equal("0.000725 m2'K/W", grid.Rows(76).Cells(1).Value)
         Answering(DialogResult.Yes, Sub() Forms.CasesForm.ComboBox2.SelectedItem = "Case1")
@@ -47,6 +40,52 @@ Public Class OtherJobsTests
         Assert.False(Forms.Calc2.Visible)
         Assert.False(Forms.Data1.Visible)
         Forms.Mainform.CaseListCheckBox.Checked = False
+    End Sub
+
+    ''' <summary>Example 1's results with the case list ticked and emptied, as Add Case needs them.</summary>
+    Private Function EmptyCaseList() As DataGridView
+        StartExample("Demo Example 1 - SI Units")
+        PressResults()
+        Forms.Mainform.CaseListCheckBox.Checked = False
+        Forms.Mainform.CaseListCheckBox.Checked = True
+        Forms.CasesForm.Show()
+        Forms.CasesForm.ClearButton.PerformClick()
+        Return Forms.CasesForm.DataGridView1
+    End Function
+
+    <Fact>
+    Public Sub CaseListCopiesItsTableToTheClipboard()
+        EmptyCaseList()
+        Answering(DialogResult.OK, Sub() Forms.Calc2.AddCaseButton.PerformClick())
+
+        Answering(DialogResult.OK, Sub() Forms.CasesForm.CopyButton.PerformClick())
+
+        Dim copied As String() = Clipboard.GetText().Split({Environment.NewLine}, StringSplitOptions.None)
+        Assert.Equal("Description" & vbTab & "Case 1", copied(0))
+        Assert.Equal("Dirt Factor:  " & vbTab & "0.000725 m2'K/W", copied(77))
+    End Sub
+
+    <Fact>
+    Public Sub AddCaseInFullColumnModeAddsTheCase()
+        Dim grid As DataGridView = EmptyCaseList()
+        Forms.CasesForm.ComboBox1.SelectedItem = "Select Full Column"
+
+        Dim seen = Answering(DialogResult.OK, Sub() Forms.Calc2.AddCaseButton.PerformClick())
+
+        Assert.Equal(1, seen.Count)
+        Assert.Equal("Case 1", grid.Columns(1).HeaderText)
+        Assert.True(Forms.CasesForm.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub SummaryCopyPutsTheReportOnTheClipboard()
+        StartExample("Demo Example 1 - SI Units")
+        PressResults()
+        Forms.Calc2.SummaryButton.PerformClick()
+
+        Answering(DialogResult.OK, Sub() Forms.Summary.CopyButton.PerformClick())
+
+        Assert.Contains("Dirt Factor: 0.000725 m2'K/W", Clipboard.GetText())
     End Sub
 
     <Fact>

@@ -16,6 +16,7 @@ Public Class UnitsTests
         units.ApplyButton.PerformClick()
         Assert.Equal("lb/hr", Forms.Data1.TubesidemassflowrateunitLabel.Text)
         Assert.Equal("'F", Forms.Data1.Stemperatureinunit.Text)
+        Assert.Equal("lb/ft3", Forms.Data1.Label29.Text)
 
         Forms.Mainform.MainunitsButton.PerformClick()
         units.SIRadioButton.Checked = True
@@ -48,8 +49,14 @@ Public Class UnitsTests
         Forms.Mainform.Show()
         Answering(DialogResult.OK, Sub() Forms.Mainform.USUnitsToolStripMenuItem.PerformClick())
         Assert.True(USUnits And Not SIUnits)
+        Forms.Mainform.MainunitsButton.PerformClick()
+        Assert.True(Forms.measurementunits.USRadioButton.Checked)
+        Forms.measurementunits.Hide()
+
         Answering(DialogResult.OK, Sub() Forms.Mainform.SiUnitsToolStripMenuItem.PerformClick())
         Assert.True(SIUnits And Not USUnits)
+        Forms.Mainform.MainunitsButton.PerformClick()
+        Assert.True(Forms.measurementunits.SIRadioButton.Checked)
     End Sub
 
     <Fact>
