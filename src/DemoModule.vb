@@ -9,9 +9,9 @@ Module DemoModule
 
     ''' <summary>
     ''' First example. Nothing is recomputed, so every input here must agree by hand with the
-    ''' figures in GetExample1Answers. Controls not assigned here keep whatever an earlier example
-    ''' or the user left on the form. The function name is never assigned, so the function returns
-    ''' Nothing and is called only for its effect on the forms.
+    ''' figures in GetExample1Answers. Its callers dispose Data1 first, so Data1 controls not
+    ''' assigned here start from their designer values. The function name is never assigned, so
+    ''' the function returns Nothing and is called only for its effect on the forms.
     ''' </summary>
     Function demoexample1() As Object
 

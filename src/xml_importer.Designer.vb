@@ -279,7 +279,7 @@ Partial Class xml_importer
         '
         Me.ViscVUnitLabel.AutoSize = True
         Me.ViscVUnitLabel.Location = New System.Drawing.Point(797, 66)
-        Me.ViscVUnitLabel.Size = New System.Drawing.Size(200, 13)
+        Me.ViscVUnitLabel.Size = New System.Drawing.Size(128, 13)
         Me.ViscVUnitLabel.Name = "ViscVUnitLabel"
         Me.ViscVUnitLabel.TabIndex = 22
         Me.ViscVUnitLabel.Text = "-"
@@ -435,7 +435,7 @@ Partial Class xml_importer
         '
         Me.TcUnitLabel.AutoSize = True
         Me.TcUnitLabel.Location = New System.Drawing.Point(797, 206)
-        Me.TcUnitLabel.Size = New System.Drawing.Size(200, 13)
+        Me.TcUnitLabel.Size = New System.Drawing.Size(128, 13)
         Me.TcUnitLabel.Name = "TcUnitLabel"
         Me.TcUnitLabel.TabIndex = 40
         Me.TcUnitLabel.Text = "-"
@@ -461,7 +461,7 @@ Partial Class xml_importer
         '
         Me.VcUnitLabel.AutoSize = True
         Me.VcUnitLabel.Location = New System.Drawing.Point(172, 346)
-        Me.VcUnitLabel.Size = New System.Drawing.Size(200, 13)
+        Me.VcUnitLabel.Size = New System.Drawing.Size(121, 13)
         Me.VcUnitLabel.Name = "VcUnitLabel"
         Me.VcUnitLabel.TabIndex = 43
         Me.VcUnitLabel.Text = "-"
@@ -573,7 +573,7 @@ Partial Class xml_importer
         '
         Me.VPUnitLabel.AutoSize = True
         Me.VPUnitLabel.Location = New System.Drawing.Point(797, 346)
-        Me.VPUnitLabel.Size = New System.Drawing.Size(200, 13)
+        Me.VPUnitLabel.Size = New System.Drawing.Size(128, 13)
         Me.VPUnitLabel.Name = "VPUnitLabel"
         Me.VPUnitLabel.TabIndex = 56
         Me.VPUnitLabel.Text = "-"
