@@ -650,12 +650,13 @@ Public Class Summary
     End Sub
 
     ''' <summary>
-    ''' The whole report, text and pictures, goes to the clipboard as rich text. Afterwards the
-    ''' selection is left covering all of the text.
+    ''' The whole report, text and pictures, goes to the clipboard as rich text, whatever was selected
+    ''' or clicked before. Afterwards the selection is left covering all of the text.
     ''' </summary>
     Private Sub CopyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyButton.Click
         On Error Resume Next
         Clipboard.Clear()
+        SummaryRichTextBox.DeselectAll()
         SummaryRichTextBox.Select(0, SummaryRichTextBox.TextLength)
         SummaryRichTextBox.Copy()
         MsgBox("Text has been copied to clipboard!", MsgBoxStyle.Information)

@@ -86,6 +86,14 @@ Public Class OtherJobsTests
         Answering(DialogResult.OK, Sub() Forms.Summary.CopyButton.PerformClick())
 
         Assert.Contains("Dirt Factor: 0.000725 m2'K/W", Clipboard.GetText())
+        ' A click in the report, through the box's own mouse handlers, then Copy again.
+        Dim box As RichTextBox = Forms.Summary.SummaryRichTextBox
+        Dim click As New MouseEventArgs(MouseButtons.Left, 1, 40, 60, 0)
+        For Each name As String In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, {click})
+        Next
+        Answering(DialogResult.OK, Sub() Forms.Summary.CopyButton.PerformClick())
+        Assert.Contains("Dirt Factor: 0.000725 m2'K/W", Clipboard.GetText())
     End Sub
 
     <Fact>
