@@ -83,7 +83,8 @@ Public Class CasesForm
     ''' headers "Case 1" and "Case 2" give "Case 1&lt;TAB&gt;Case 2" and a line break.
     ''' </summary>
     Private Sub CopyDataGridViewToClipboard(ByRef dgv As DataGridView)
-        On Error Resume Next
+        ' A failing step goes to CopyButton_Click, which reports it instead of the copied message.
+        On Error GoTo 0
         ' Add the grid's contents to the clipboard.
         Dim result As String = ""
         ' Columns are walked in display order and hidden ones are skipped, so a reordered grid

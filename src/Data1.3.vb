@@ -30,7 +30,7 @@ Partial Public Class Data1
             .Rows.Add("Vaporizers", "---", "---", "---", "---", "---")
             ' The US columns use 1 W/m2'C = 0.17611 Btu/ft2h'F, e.g. 1000 gives 176.11 and 1500
             ' gives 264.17; the SI average is the midpoint, (1000 + 1500) / 2 = 1250.
-            .Rows.Add("Steam", "Aqueous solutions", "1000 - 1500", "1250", "176.11 - 264.17", "220.11")
+            .Rows.Add("Steam", "Aqueous solutions", "1000 - 1500", "1250", "176.11 - 264.17", "220.14")
             .Rows.Add("Steam", "Light organics", "900 - 1200", "1050", "158.499 - 211.33", "184.9")
             .Rows.Add("Steam", "Heavy organics", "600 - 900", "750", "105.67 - 158.50", "132.1")
             .Rows.Add("Heat Transfer (hot) oil", "Refinery hydrocarbons", "250 - 550", "400", "44.03 - 96.86", "70.44")

@@ -211,9 +211,9 @@ Partial Public Class Data1
 
         Dim afterd As Double
 
-        ' In VB an empty string equals Nothing, so a blank diameter leaves the clearance box
-        ' untouched.
-        If TubeoutsidediameterTextBox.Text = Nothing Then
+        ' In VB an empty string equals Nothing, so a blank diameter or pitch leaves the clearance
+        ' box untouched.
+        If TubeoutsidediameterTextBox.Text = Nothing Or TubepitchTextBox.Text = Nothing Then
             Exit Sub
         End If
 
@@ -231,7 +231,7 @@ Partial Public Class Data1
         On Error Resume Next
 
         Dim afterd As Double
-        If TubepitchTextBox.Text = Nothing Then
+        If TubepitchTextBox.Text = Nothing Or TubeoutsidediameterTextBox.Text = Nothing Then
             Exit Sub
         End If
 
@@ -268,9 +268,9 @@ Partial Public Class Data1
                 PsatLabel.Enabled = True
                 PsatTextBox.Enabled = True
                 PsatUnitLabel.Enabled = True
-                ' The boiling point text is compared as a number. An empty or zero boiling point
-                ' falls back to the outlet temperature for Tsat.
-                If SboilingpointextBox.Text <> Nothing AndAlso SboilingpointextBox.Text <> 0 Then
+                ' The boiling point text is compared as a number. An empty, non-numeric or zero
+                ' boiling point falls back to the outlet temperature for Tsat.
+                If IsNumeric(SboilingpointextBox.Text) AndAlso SboilingpointextBox.Text <> 0 Then
                     TsatTextBox.Text = SboilingpointextBox.Text
                 Else
                     TsatTextBox.Text = STemperatureoutTextBox.Text

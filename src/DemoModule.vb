@@ -131,7 +131,7 @@ Module DemoModule
     End Function
     ''' <summary>
     ''' Second example: steam condenses in the tubes and the tube mass flow is solved for.
-    ''' SvapourmassflowCheckBox is not set here, so it keeps its earlier state, and
+    ''' SvapourmassflowCheckBox is not set here, so it keeps its designer state, and
     ''' GetExample2Answers reads it.
     ''' </summary>
     Function demoexample2() As Object
@@ -290,8 +290,8 @@ Module DemoModule
         ' 100/ln(2.333) = 118.02.
         Data1.STemperatureoutTextBox.Text = "400"
         ' This is checked so the shell vapour flow is solved for. SvapourmassflowrateTextBox and
-        ' SboilingpointextBox are not set in this example and keep their earlier text.
-        ' TubesidemassflowratecalculateCheckBox is not cleared either, and GetExample3Answers
+        ' SboilingpointextBox are not set in this example and keep their designer text.
+        ' TubesidemassflowratecalculateCheckBox is not set either, and GetExample3Answers
         ' reads it too.
         Data1.SvapourmassflowCheckBox.Checked = True
         Data1.MolWtTextBox.Text = "114.23"
@@ -572,8 +572,7 @@ Module DemoModule
     ''' Items.Add append to what the grid and listbox already hold.
     ''' </summary>
     Function GetExample1Answers() As Object
-        ' Visibility follows the two unknown-flow checkboxes as they currently stand on Data1,
-        ' including states carried over from another example.
+        ' Visibility follows the two unknown-flow checkboxes as they currently stand on Data1.
         If ((Data1.TubesidemassflowratecalculateCheckBox.Checked = True) Or (Data1.SvapourmassflowCheckBox.Checked = True)) Then
             Calc2.UnknownmassflowLabel1.Visible = True
             Calc2.UnknownmassflowLabel2.Visible = True

@@ -57,8 +57,8 @@ Public Class LoadForm
                 msgResult = MsgBox("Are you sure you want to delete the selected project?", vbQuestion Or vbYesNo)
 
                 If msgResult = MsgBoxResult.Yes Then
-                    ' If deletion throws, the Catch below skips the refresh and the list keeps its
-                    ' old entries.
+                    ' If deletion throws, the Catch below shows the error, skips the refresh and the
+                    ' list keeps its old entries.
                     File.Delete(Application.StartupPath & "\Saved_Cases\" & ProjectPath)
 
                     ' Reload from disk instead of removing the item, so the list matches what is
@@ -79,7 +79,7 @@ Public Class LoadForm
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox("An error has occurred: " & ex.Message)
         End Try
     End Sub
 

@@ -590,14 +590,14 @@ Public Class Mainform
             sw.Close()
 
             ' The session flags change only after the file is written. If the write throws,
-            ' nothing changes and no message is shown.
+            ' nothing changes and the error is shown.
             SIUnits = True
             USUnits = False
 
             MsgBox("The software will always load with SI Units as default units", MsgBoxStyle.Information, "Settings")
 
         Catch ex As Exception
-
+            MsgBox("An error has occurred: " & ex.Message)
         End Try
     End Sub
 
@@ -620,7 +620,7 @@ Public Class Mainform
 
             MsgBox("The software will always load with English (US) Units as default units", MsgBoxStyle.Information, "Settings")
         Catch ex As Exception
-
+            MsgBox("An error has occurred: " & ex.Message)
         End Try
     End Sub
 

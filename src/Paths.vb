@@ -8,21 +8,23 @@ Public Class Paths
         On Error Resume Next
         OpenFileDialog1.Filter = "Executable EXE File (*.EXE)|*.EXE|All Files (*.*)|*.*"
         OpenFileDialog1.InitialDirectory = Application.StartupPath
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' Set database path
         PathTextBox.Text = OpenFileDialog1.FileName
         PathTextBox.Text = OpenFileDialog1.FileName
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' Under On Error Resume Next, if the file cannot be opened, the write and close are
-        ' skipped but "Saved!" still shows.
-        On Error Resume Next
+        ' If the file cannot be opened or written, the error is shown instead of "Saved!".
+        On Error GoTo SaveFailed
         ' This overwrites the file each time, and the form loads only its first line back.
         Dim tw As System.IO.StreamWriter = New System.IO.StreamWriter(Application.StartupPath + "\dblocation.txt")
         tw.WriteLine(PathTextBox.Text)
         tw.Close()
         MsgBox("Saved!", MsgBoxStyle.Information)
+        Exit Sub
+SaveFailed:
+        MsgBox("An error has occurred: " & Err.Description)
     End Sub
 
     Private Sub Paths_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -45,7 +47,7 @@ Public Class Paths
             tw.WriteLine(PathTextBox.Text)
             tw.Close()
         Catch ex As Exception
-
+            MsgBox("An error has occurred: " & ex.Message)
         End Try
     End Sub
 
@@ -56,7 +58,7 @@ Public Class Paths
             tw.WriteLine(PathTextBox.Text)
             tw.Close()
         Catch ex As Exception
-
+            MsgBox("An error has occurred: " & ex.Message)
         End Try
     End Sub
 

@@ -316,7 +316,7 @@ Public Class Summary
             ' the drawings.
             Dim LineCount As Integer = SummaryRichTextBox.Lines.Count()
 
-            For i As Integer = 0 To LineCount
+            For i As Integer = 0 To LineCount - 1
 
                 Dim Line As String = SummaryRichTextBox.Lines(i)
                 ' The colour set on the next line applies only to the selected range, so each line
@@ -620,7 +620,7 @@ Public Class Summary
             ' The lines are coloured last, after every insertion, as in the refresh handler.
             Dim LineCount As Integer = SummaryRichTextBox.Lines.Count()
 
-            For i As Integer = 0 To LineCount
+            For i As Integer = 0 To LineCount - 1
 
                 Dim Line As String = SummaryRichTextBox.Lines(i)
                 SummaryRichTextBox.[Select](SummaryRichTextBox.GetFirstCharIndexFromLine(i), Line.Length)
@@ -635,7 +635,8 @@ Public Class Summary
     ''' number, the name starts with the underscore.
     ''' </summary>
     Private Sub summarysavesummeryButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles summarysavesummeryButton.Click
-        On Error Resume Next
+        ' A file that cannot be written is reported instead of "File Saved".
+        On Error GoTo SaveFailed
         Dim filname As String = Mainform.ProjectnoTextBox.Text & "_Design Summary.doc"
         ' Nothing is written unless a folder is chosen; cancelling only shows the message.
         If FolderBrowserDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
@@ -647,6 +648,9 @@ Public Class Summary
         Else
             MsgBox("Operation canceled!", MsgBoxStyle.Critical)
         End If
+        Exit Sub
+SaveFailed:
+        MsgBox("An error has occurred: " & Err.Description, MsgBoxStyle.Critical)
     End Sub
 
     ''' <summary>
@@ -654,12 +658,15 @@ Public Class Summary
     ''' or clicked before. Afterwards the selection is left covering all of the text.
     ''' </summary>
     Private Sub CopyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyButton.Click
-        On Error Resume Next
+        On Error GoTo CopyFailed
         Clipboard.Clear()
         SummaryRichTextBox.DeselectAll()
         SummaryRichTextBox.Select(0, SummaryRichTextBox.TextLength)
         SummaryRichTextBox.Copy()
         MsgBox("Text has been copied to clipboard!", MsgBoxStyle.Information)
+        Exit Sub
+CopyFailed:
+        MsgBox("An error has occurred: " & Err.Description, MsgBoxStyle.Critical)
     End Sub
 
 

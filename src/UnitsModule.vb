@@ -54,9 +54,9 @@ Module UnitsModule
         If PrefUnit = "M" Then Quantity = 1000000
         If PrefUnit = "G" Then Quantity = 1000000000
         If PrefUnit = "c" Then Quantity = 1 / 10
-        If PrefUnit = "m" Then Quantity = 1 / 100
-        If PrefUnit = "u" Then Quantity = 1 / 100000
-        If PrefUnit = "n" Then Quantity = 1 / 100000000
+        If PrefUnit = "m" Then Quantity = 1 / 1000
+        If PrefUnit = "u" Then Quantity = 1 / 1000000
+        If PrefUnit = "n" Then Quantity = 1 / 1000000000
 
         Get_Pref_Unit_Multiplier = Quantity
     End Function

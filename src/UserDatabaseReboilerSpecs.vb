@@ -1,7 +1,8 @@
 Imports System.IO
 Public Class UserdatabaseReboilerspecs
     Private Sub userdatareboilerspecsaddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles userdatareboilerspecsaddButton.Click
-        On Error Resume Next
+        ' A file that cannot be created or written is reported instead of the added message.
+        On Error GoTo AddFailed
         Dim path, IID As String
         Dim sr As StreamWriter
 
@@ -47,6 +48,9 @@ Public Class UserdatabaseReboilerspecs
         ' twice.
         ListBox1.Items.Clear()
         mydbfiles()
+        Exit Sub
+AddFailed:
+        MsgBox(Err.Description, MsgBoxStyle.Critical)
     End Sub
 
     Private Sub userdatreboilerspecsloadspecsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles userdatreboilerspecsloadspecsButton.Click
@@ -98,7 +102,7 @@ Public Class UserdatabaseReboilerspecs
     End Sub
 
     Private Sub userdatareboilerspecsdeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles userdatareboilerspecsdeleteButton.Click
-        ' Unlike the other handlers, a failed delete is reported in a message box rather than
+        ' As in the add handler, a failed delete is reported in a message box rather than
         ' ignored.
         Try
             Dim FileName As String

@@ -89,7 +89,8 @@ Partial Public Class excelimport
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles importsaecellrefButton.Click
-        On Error Resume Next
+        ' A file that cannot be opened or written is reported instead of "Saved!".
+        On Error GoTo SaveFailed
         Dim cellrefstreamwriter As IO.StreamWriter
         ' The file sits beside the executable and is overwritten on each save. Its 27 lines are,
         ' in order: the workbook path, the sheet name, 13 shell-side references and 12 tube-side
@@ -129,6 +130,9 @@ Partial Public Class excelimport
 
         cellrefstreamwriter.Close()
         MsgBox("Saved!", MsgBoxStyle.Information)
+        Exit Sub
+SaveFailed:
+        MsgBox("An error has occurred: " & Err.Description, MsgBoxStyle.Critical)
     End Sub
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles impportloadcellsrefButton.Click
@@ -323,7 +327,7 @@ Partial Public Class excelimport
 
             ' From here on every error resumes at the next statement. A blank or invalid cell
             ' reference therefore skips its own lines and leaves the matching value box with
-            ' whatever it showed before.
+            ' whatever it showed before; a message says so once Excel has quit.
             On Error Resume Next
 
             m_objExcel = New Excel.Application
@@ -407,6 +411,7 @@ Partial Public Class excelimport
             m_objBook = Nothing
             m_objExcel.Quit()
             m_objExcel = Nothing
+            If Err.Number <> 0 Then MsgBox("Some values could not be imported. Please check the workbook, the sheet name and the cell references.", MsgBoxStyle.Critical)
 
         End If
     End Sub

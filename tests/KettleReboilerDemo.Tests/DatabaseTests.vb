@@ -70,6 +70,10 @@ Public Class DatabaseTests
         Assert.Equal("0.0002", editor.userdatafaulingfactoTextBox.Text)
         Assert.Equal("2676", editor.userdataenthalpyofliquidoutlettempTextBox.Text)
 
+        editor.ComponentTextBox.Text = "Water/Steam"
+        Dim refused = Answering(DialogResult.OK, Sub() editor.AddButton.PerformClick())
+        Assert.StartsWith("An error has occurred", Assert.Single(refused))
+
         Answering(DialogResult.Yes, Sub() list.RemoveButton.PerformClick())
         Assert.False(File.Exists(Path.Combine(Application.StartupPath, "UserDB", "Components", "TestFluid.usrdb")))
         Assert.DoesNotContain("TestFluid.usrdb", list.ComponentsListBox.Items.Cast(Of String)())
@@ -95,6 +99,10 @@ Public Class DatabaseTests
 
         Answering(DialogResult.Yes, Sub() specs.userdatareboilerspecsdeleteButton.PerformClick())
         Assert.DoesNotContain("SpecTest.usrdb", specs.ListBox1.Items.Cast(Of String)())
+
+        specs.identifierTextBox.Text = "E-101/A"
+        Dim refused = Answering(DialogResult.OK, Sub() specs.userdatareboilerspecsaddButton.PerformClick())
+        Assert.DoesNotContain("has been added", Assert.Single(refused))
     End Sub
 
     <Fact>
@@ -107,7 +115,7 @@ Public Class DatabaseTests
         Answering(DialogResult.OK, Sub() Press(import.impportloadcellsrefButton))
         Assert.Equal("reboiler.xlsx", import.FileTextBox.Text)
 
-        Press(import.importvaluesButton)
+        Assert.Empty(Answering(DialogResult.OK, Sub() Press(import.importvaluesButton)))
 
         Assert.Equal("O-Dichlorobenzene", import.simportednameimportedvalueTextBox.Text)
         Assert.Equal("0", import.simportedinlettempTextBox.Text)
@@ -117,18 +125,31 @@ Public Class DatabaseTests
 
         import.SimportedinlettempcellrefTextBox.Text = "B0"
         import.simportedinlettempTextBox.Text = "kept"
-        Press(import.importvaluesButton)
+        Dim seen = Answering(DialogResult.OK, Sub() Press(import.importvaluesButton))
         Assert.Equal("kept", import.simportedinlettempTextBox.Text)
+        Assert.StartsWith("Some values could not be imported", Assert.Single(seen))
 
         import.SheetnameTextBox.Text = "NoSuchSheet"
         import.simportedinlettempTextBox.Text = "kept"
-        Press(import.importvaluesButton)
+        seen = Answering(DialogResult.OK, Sub() Press(import.importvaluesButton))
         Assert.Equal("kept", import.simportedinlettempTextBox.Text)
+        Assert.StartsWith("Some values could not be imported", Assert.Single(seen))
 
         Answering(DialogResult.OK, Sub() Press(import.importsaecellrefButton))
         import.SheetnameTextBox.Text = ""
         Answering(DialogResult.OK, Sub() Press(import.impportloadcellsrefButton))
         Assert.Equal("NoSuchSheet", import.SheetnameTextBox.Text)
+
+        ' A folder in the file's place, which cannot be written as a file.
+        Dim cellref As String = Path.Combine(Application.StartupPath, "cellref.dat")
+        File.Delete(cellref)
+        Directory.CreateDirectory(cellref)
+        Try
+            seen = Answering(DialogResult.OK, Sub() Press(import.importsaecellrefButton))
+        Finally
+            Directory.Delete(cellref)
+        End Try
+        Assert.StartsWith("An error has occurred", Assert.Single(seen))
     End Sub
 
     <Fact>

@@ -115,10 +115,13 @@ Public Class DesignTests
 
     <Fact>
     Public Sub ResultsShowTheExampleStoredAnswers()
+        Forms.Mainform.Show()
+        Forms.Mainform.ExampleComboBox.Text = "Demo Example 2 - SI Units"
         StartExample("Demo Example 1 - SI Units")
         PressResults()
 
         Assert.True(Forms.Calc2.Visible)
+        Assert.False(Forms.Data1.TubesidemassflowratecalculateCheckBox.Checked Or Forms.Data1.SvapourmassflowCheckBox.Checked)
         Assert.Equal("35", Forms.Calc2.NumberoftubesLabel1.Text)
         Assert.Contains("No Errors or warnings detected!", Forms.errorForm.ErrorsListBox.Items.Cast(Of String)())
     End Sub

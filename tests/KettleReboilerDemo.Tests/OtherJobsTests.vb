@@ -78,7 +78,7 @@ Public Class OtherJobsTests
     End Sub
 
     <Fact>
-    Public Sub SummaryCopyPutsTheReportOnTheClipboard()
+    Public Sub SummaryIsCopiedToTheClipboardAndSaved()
         StartExample("Demo Example 1 - SI Units")
         PressResults()
         Forms.Calc2.SummaryButton.PerformClick()
@@ -94,6 +94,15 @@ Public Class OtherJobsTests
         Next
         Answering(DialogResult.OK, Sub() Forms.Summary.CopyButton.PerformClick())
         Assert.Contains("Dirt Factor: 0.000725 m2'K/W", Clipboard.GetText())
+
+        ' Save into a chosen folder; a project number that is not a plain file name is refused.
+        Forms.Summary.FolderBrowserDialog1.SelectedPath = IO.Path.GetTempPath()
+        Forms.Mainform.ProjectnoTextBox.Text = "P-7"
+        Answering(DialogResult.OK, Sub() Forms.Summary.summarysavesummeryButton.PerformClick())
+        Assert.Contains("Dirt Factor", IO.File.ReadAllText(IO.Path.Combine(IO.Path.GetTempPath(), "P-7_Design Summary.doc")))
+        Forms.Mainform.ProjectnoTextBox.Text = "P/7"
+        Dim seen = Answering(DialogResult.OK, Sub() Forms.Summary.summarysavesummeryButton.PerformClick())
+        Assert.StartsWith("An error has occurred", Assert.Single(seen))
     End Sub
 
     <Fact>
@@ -102,10 +111,21 @@ Public Class OtherJobsTests
         Forms.Mainform.SetLocationToolStripMenuItem.PerformClick()
         Forms.Paths.RadioButton2.Checked = True
 
-        Dim location As String = IO.File.ReadAllLines(IO.Path.Combine(Application.StartupPath, "dblocation.txt"))(0)
+        Dim locationFile As String = IO.Path.Combine(Application.StartupPath, "dblocation.txt")
+        Dim location As String = IO.File.ReadAllLines(locationFile)(0)
         Assert.Equal(Forms.Paths.PathTextBox.Text, location)
         Dim seen = Answering(DialogResult.OK, Sub() Forms.Mainform.ViewToolStripMenuItem1.PerformClick())
         Assert.Contains(seen, Function(text) text.StartsWith("An error has occurred"))
+
+        ' A folder in the file's place, which cannot be written as a file.
+        IO.File.Delete(locationFile)
+        IO.Directory.CreateDirectory(locationFile)
+        Try
+            Dim refused = Answering(DialogResult.OK, Sub() Forms.Paths.Button2.PerformClick())
+            Assert.StartsWith("An error has occurred", Assert.Single(refused))
+        Finally
+            IO.Directory.Delete(locationFile)
+        End Try
     End Sub
 
     <Fact>

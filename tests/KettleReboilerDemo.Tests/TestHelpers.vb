@@ -41,7 +41,7 @@ Friend Module TestHelpers
         Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "samples", name)
     End Function
 
-    ''' <summary>Runs a step, recording each message box it shows and closing it with the answer.</summary>
+    ''' <summary>Runs a step, recording each message box it shows and closing it, or a file or folder dialog, with the answer.</summary>
     Friend Function Answering(ByVal answer As DialogResult, ByVal stepToRun As Action) As List(Of String)
         Dim seen As New List(Of String)
         Dim timer As New Timer With {.Interval = 50}
@@ -49,6 +49,8 @@ Friend Module TestHelpers
                                    For Each box As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                        If box.GetType().Name = "MessageBoxForm" Then
                                            seen.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                                           box.DialogResult = answer
+                                       ElseIf box.GetType().Name = "DialogForm" Then
                                            box.DialogResult = answer
                                        End If
                                    Next
