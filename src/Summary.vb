@@ -635,14 +635,15 @@ Public Class Summary
     ''' number, the name starts with the underscore.
     ''' </summary>
     Private Sub summarysavesummeryButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles summarysavesummeryButton.Click
-        ' A file that cannot be written is reported instead of "File Saved".
-        On Error GoTo SaveFailed
+        On Error Resume Next
         Dim filname As String = Mainform.ProjectnoTextBox.Text & "_Design Summary.doc"
         ' Nothing is written unless a folder is chosen; cancelling only shows the message.
         If FolderBrowserDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Clipboard.Clear()
             ' SaveFile with only a path writes Rich Text Format, so the .doc file holds RTF
-            ' content, including the pasted pictures.
+            ' content, including the pasted pictures. A file that cannot be written is reported
+            ' instead of "File Saved".
+            On Error GoTo SaveFailed
             SummaryRichTextBox.SaveFile(FolderBrowserDialog1.SelectedPath & "\" & filname)
             MsgBox("File Saved to " & vbCrLf & FolderBrowserDialog1.SelectedPath, MsgBoxStyle.Information)
         Else

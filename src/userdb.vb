@@ -67,11 +67,11 @@ Public Class userdb
             End If
         End If
 
+        ' A file that cannot be created or written is reported instead of "Saved!".
+        On Error GoTo SaveFailed
         ' The line order below is the record layout, and any reader must follow it. Fouling
         ' factor, latent heat and outlet enthalpy write the unit before the value. Prandtl number
         ' has no unit line. Specific gravity writes its label, which the unit handlers never set.
-        ' A file that cannot be created or written is reported instead of "Saved!".
-        On Error GoTo SaveFailed
         fileout = System.IO.File.CreateText(startuppath & "\UserDB\Components\" & filename)
         fileout.WriteLine(ComponentTextBox.Text)
         fileout.WriteLine(UnitsComboBox.Text)
