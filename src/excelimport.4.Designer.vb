@@ -1,4 +1,0 @@
-Partial Class excelimport
-    Inherits System.Windows.Forms.Form
-
-End Class
