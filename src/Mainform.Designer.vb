@@ -25,11 +25,11 @@ Partial Class Mainform
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Mainform))
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NewCaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ImportFromMxsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LoadToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ImportFromMsExcelToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CalculationSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DatabaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -55,9 +55,9 @@ Partial Class Mainform
         Me.DefaultUnitsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SIUnitsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.EnglishUSUnitsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AboutToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AboutToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VisitGarreTorcomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VisitGarreTornetToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VisitWelrenorcomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -128,19 +128,19 @@ Partial Class Mainform
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpToolStripMenuItem, Me.DatabaseToolStripMenuItem, Me.StartToolStripMenuItem, Me.SetUnitsToolStripMenuItem, Me.HelpToolStripMenuItem2, Me.BUYNOWToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.DatabaseToolStripMenuItem, Me.StartToolStripMenuItem, Me.SetUnitsToolStripMenuItem, Me.HelpToolStripMenuItem, Me.BUYNOWToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(522, 24)
         Me.MenuStrip1.TabIndex = 0
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'HelpToolStripMenuItem
+        'FileToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewCaseToolStripMenuItem, Me.HelpToolStripMenuItem1, Me.AboutToolStripMenuItem, Me.ImportFromMxsToolStripMenuItem, Me.CalculationSettingsToolStripMenuItem, Me.ExitToolStripMenuItem})
-        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
-        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
-        Me.HelpToolStripMenuItem.Text = "File"
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewCaseToolStripMenuItem, Me.LoadToolStripMenuItem, Me.SaveToolStripMenuItem, Me.ImportFromMsExcelToolStripMenuItem, Me.CalculationSettingsToolStripMenuItem, Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
+        Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
+        Me.FileToolStripMenuItem.Text = "File"
         '
         'NewCaseToolStripMenuItem
         '
@@ -148,23 +148,23 @@ Partial Class Mainform
         Me.NewCaseToolStripMenuItem.Size = New System.Drawing.Size(187, 22)
         Me.NewCaseToolStripMenuItem.Text = "New Case"
         '
-        'HelpToolStripMenuItem1
+        'LoadToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem1.Name = "HelpToolStripMenuItem1"
-        Me.HelpToolStripMenuItem1.Size = New System.Drawing.Size(187, 22)
-        Me.HelpToolStripMenuItem1.Text = "Load"
+        Me.LoadToolStripMenuItem.Name = "LoadToolStripMenuItem"
+        Me.LoadToolStripMenuItem.Size = New System.Drawing.Size(187, 22)
+        Me.LoadToolStripMenuItem.Text = "Load"
         '
-        'AboutToolStripMenuItem
+        'SaveToolStripMenuItem
         '
-        Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
-        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(187, 22)
-        Me.AboutToolStripMenuItem.Text = "Save"
+        Me.SaveToolStripMenuItem.Name = "SaveToolStripMenuItem"
+        Me.SaveToolStripMenuItem.Size = New System.Drawing.Size(187, 22)
+        Me.SaveToolStripMenuItem.Text = "Save"
         '
-        'ImportFromMxsToolStripMenuItem
+        'ImportFromMsExcelToolStripMenuItem
         '
-        Me.ImportFromMxsToolStripMenuItem.Name = "ImportFromMxsToolStripMenuItem"
-        Me.ImportFromMxsToolStripMenuItem.Size = New System.Drawing.Size(187, 22)
-        Me.ImportFromMxsToolStripMenuItem.Text = "Import from Ms Excel"
+        Me.ImportFromMsExcelToolStripMenuItem.Name = "ImportFromMsExcelToolStripMenuItem"
+        Me.ImportFromMsExcelToolStripMenuItem.Size = New System.Drawing.Size(187, 22)
+        Me.ImportFromMsExcelToolStripMenuItem.Text = "Import from Ms Excel"
         '
         'CalculationSettingsToolStripMenuItem
         '
@@ -322,24 +322,24 @@ Partial Class Mainform
         Me.EnglishUSUnitsToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
         Me.EnglishUSUnitsToolStripMenuItem.Text = "English (U.S) Units"
         '
-        'HelpToolStripMenuItem2
+        'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem1, Me.AboutToolStripMenuItem2, Me.VisitGarreTorcomToolStripMenuItem, Me.VisitGarreTornetToolStripMenuItem, Me.VisitWelrenorcomToolStripMenuItem})
-        Me.HelpToolStripMenuItem2.Name = "HelpToolStripMenuItem2"
-        Me.HelpToolStripMenuItem2.Size = New System.Drawing.Size(44, 20)
-        Me.HelpToolStripMenuItem2.Text = "Help"
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpFileToolStripMenuItem, Me.AboutToolStripMenuItem, Me.VisitGarreTorcomToolStripMenuItem, Me.VisitGarreTornetToolStripMenuItem, Me.VisitWelrenorcomToolStripMenuItem})
+        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
+        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.HelpToolStripMenuItem.Text = "Help"
         '
-        'AboutToolStripMenuItem1
+        'HelpFileToolStripMenuItem
         '
-        Me.AboutToolStripMenuItem1.Name = "AboutToolStripMenuItem1"
-        Me.AboutToolStripMenuItem1.Size = New System.Drawing.Size(265, 22)
-        Me.AboutToolStripMenuItem1.Text = "Help"
+        Me.HelpFileToolStripMenuItem.Name = "HelpFileToolStripMenuItem"
+        Me.HelpFileToolStripMenuItem.Size = New System.Drawing.Size(265, 22)
+        Me.HelpFileToolStripMenuItem.Text = "Help"
         '
-        'AboutToolStripMenuItem2
+        'AboutToolStripMenuItem
         '
-        Me.AboutToolStripMenuItem2.Name = "AboutToolStripMenuItem2"
-        Me.AboutToolStripMenuItem2.Size = New System.Drawing.Size(265, 22)
-        Me.AboutToolStripMenuItem2.Text = "About"
+        Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
+        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(265, 22)
+        Me.AboutToolStripMenuItem.Text = "About"
         '
         'VisitGarreTorcomToolStripMenuItem
         '
@@ -1049,10 +1049,10 @@ Partial Class Mainform
 
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ImportFromMxsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportFromMsExcelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -1065,9 +1065,9 @@ Partial Class Mainform
     Friend WithEvents SetUnitsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SiUnitsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents USUnitsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VisitGarreTorcomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VisitGarreTornetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label1 As System.Windows.Forms.Label

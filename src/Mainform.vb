@@ -150,7 +150,7 @@ Public Class Mainform
         End Try
     End Sub
 
-    Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
+    Private Sub LoadToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadToolStripMenuItem.Click
         Try
             LoadForm.Visible = True
             LoadForm.BringToFront()
@@ -160,7 +160,7 @@ Public Class Mainform
         End Try
     End Sub
 
-    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
 
         Try
             SaveForm.Visible = True
@@ -171,7 +171,7 @@ Public Class Mainform
         End Try
     End Sub
 
-    Private Sub ImportFromMxsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportFromMxsToolStripMenuItem.Click
+    Private Sub ImportFromMsExcelToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportFromMsExcelToolStripMenuItem.Click
 
         Try
             excelimport.Visible = True
@@ -220,13 +220,13 @@ Public Class Mainform
             ' Only the first line of dblocation.txt is used. A missing file throws here, and the
             ' Catch reports it.
             Dim streamread As New System.IO.StreamReader(Application.StartupPath & "\dblocation.txt")
-            Dim mxsfilename As String
-            mxsfilename = streamread.ReadLine()
+            Dim dblocation As String
+            dblocation = streamread.ReadLine()
             streamread.Close()
 
             ' The path is opened through the shell with its associated program. An empty first
             ' line makes this call fail, and the Catch reports it.
-            Process.Start(mxsfilename)
+            Process.Start(dblocation)
         Catch ex As Exception
             MsgBox("An error has occurred: " & ex.Message)
         End Try
@@ -307,7 +307,7 @@ Public Class Mainform
         End Try
     End Sub
 
-    Private Sub AboutToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem2.Click
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         Try
             Aboutver.Visible = True
             Aboutver.BringToFront()
@@ -345,7 +345,7 @@ Public Class Mainform
         End Try
     End Sub
 
-    Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel2.LinkClicked
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel2.LinkClicked
         Try
             System.Diagnostics.Process.Start("www.vendorportal.example")
         Catch ex As Exception
@@ -365,7 +365,7 @@ Public Class Mainform
         End Try
     End Sub
 
-    Private Sub AboutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem1.Click
+    Private Sub HelpFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpFileToolStripMenuItem.Click
         Try
             System.Diagnostics.Process.Start(Application.StartupPath & "\krdhelp.pdf")
         Catch ex As Exception
