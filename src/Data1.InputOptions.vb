@@ -609,7 +609,7 @@ Partial Public Class Data1
 
     End Sub
 
-    Private Sub TubesideviscocityatpipewallCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TubesideIgnoreviscCheckBox.CheckedChanged
+    Private Sub TubesideIgnoreviscCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TubesideIgnoreviscCheckBox.CheckedChanged
         On Error Resume Next
 
         If TubesideIgnoreviscCheckBox.Checked Then

@@ -67,7 +67,7 @@ Partial Public Class excelimport
 
     End Sub
 
-    Private Sub BrowseBtn_Click(sender As Object, e As System.EventArgs) Handles importbrowseButton.Click
+    Private Sub importbrowseButton_Click(sender As Object, e As System.EventArgs) Handles importbrowseButton.Click
         On Error Resume Next
 
         OpenExcelFile.Filter = "MsExcel xls 2003 File (*.XLS)|*.XLS|xlsx 2010 File (*.XLSX)|*.XLSX|All Files (*.*)|*.*"
@@ -83,18 +83,18 @@ Partial Public Class excelimport
 
     End Sub
 
-    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles importcloseButton.Click
+    Private Sub importcloseButton_Click(sender As System.Object, e As System.EventArgs) Handles importcloseButton.Click
         Me.Close()
 
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles importsaecellrefButton.Click
+    Private Sub importsaecellrefButton_Click(sender As System.Object, e As System.EventArgs) Handles importsaecellrefButton.Click
         ' A file that cannot be opened or written is reported instead of "Saved!".
         On Error GoTo SaveFailed
         Dim cellrefstreamwriter As IO.StreamWriter
         ' The file sits beside the executable and is overwritten on each save. Its 27 lines are,
         ' in order: the workbook path, the sheet name, 13 shell-side references and 12 tube-side
-        ' references. Button4_Click reads them back in exactly this order, so a line added,
+        ' references. impportloadcellsrefButton_Click reads them back in exactly this order, so a line added,
         ' removed or moved here must be changed there too.
         cellrefstreamwriter = New IO.StreamWriter(Application.StartupPath & "\cellref.dat")
         cellrefstreamwriter.WriteLine(FileTextBox.Text)
@@ -135,14 +135,14 @@ SaveFailed:
         MsgBox("An error has occurred: " & Err.Description, MsgBoxStyle.Critical)
     End Sub
 
-    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles impportloadcellsrefButton.Click
+    Private Sub impportloadcellsrefButton_Click(sender As System.Object, e As System.EventArgs) Handles impportloadcellsrefButton.Click
         ' A missing file raises an error that is shown in a message box, and the boxes filled so
         ' far keep their new text. If the file has fewer than 27 lines, ReadLine returns Nothing
         ' for the rest and those boxes are cleared.
         Try
             Dim cellrefstreamreader As IO.StreamReader
             cellrefstreamreader = New IO.StreamReader(Application.StartupPath & "\cellref.dat")
-            ' This read must stay in step with the write order in Button1_Click. One line out of
+            ' This read must stay in step with the write order in importsaecellrefButton_Click. One line out of
             ' place shifts every later reference into the wrong box.
             FileTextBox.Text = cellrefstreamreader.ReadLine()
             SheetnameTextBox.Text = cellrefstreamreader.ReadLine()
@@ -180,7 +180,7 @@ SaveFailed:
         End Try
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UssheetnameRadioButton.CheckedChanged
+    Private Sub UssheetnameRadioButton_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles UssheetnameRadioButton.CheckedChanged
         On Error Resume Next
         SIUnits = False
         USUnits = True
@@ -231,7 +231,7 @@ SaveFailed:
         imoportedmaxpressuredropunitLabel.Text = Pressuredropunit
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles SisheetnameRadioButton.CheckedChanged
+    Private Sub SisheetnameRadioButton_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles SisheetnameRadioButton.CheckedChanged
         On Error Resume Next
 
         ' These flags are set unconditionally whenever this button's state changes, and the labels
@@ -285,7 +285,7 @@ SaveFailed:
 
     End Sub
 
-    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles importvaluesButton.Click
+    Private Sub importvaluesButton_Click(sender As System.Object, e As System.EventArgs) Handles importvaluesButton.Click
         ' Only the workbook path is checked for emptiness. The sheet name and the cell references
         ' are not checked before Excel starts.
         If FileTextBox.Text = "" Then
@@ -376,7 +376,7 @@ SaveFailed:
 
             ' An empty cell gives an empty box. A reference covering several cells returns an
             ' array that cannot convert to String, so that box keeps its previous text.
-            CType(Me.simportednameimportedvalueTextBox, TextBox).Text = CType(NameCells.Value, String)
+            Me.simportednameimportedvalueTextBox.Text = CType(NameCells.Value, String)
             Me.simportedinlettempTextBox.Text = CType(InletTempCells.Value, String)
             Me.simportedoutlettempimportedvalueTextBox.Text = CType(OutletTempCells.Value, String)
             Me.simportedenthapyofliquidimportedvalueTextBox.Text = CType(EnthalpyOfLiquidCells.Value, String)
@@ -416,7 +416,7 @@ SaveFailed:
         End If
     End Sub
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles importloadtoshellsideButton.Click
+    Private Sub importloadtoshellsideButton_Click(sender As System.Object, e As System.EventArgs) Handles importloadtoshellsideButton.Click
         On Error Resume Next
         MsgBox("This feature is disabled in this demo version", MsgBoxStyle.Information, Title:="Demo version limitations")
 
