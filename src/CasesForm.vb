@@ -56,7 +56,7 @@ Public Class CasesForm
     Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
         On Error Resume Next
         Dim UserAnswerremove As String
-        UserAnswerremove = MsgBox("Are you sure you want to delete " & ComboBox2.Text & "?", CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgBoxStyle), "Delete Case")
+        UserAnswerremove = MsgBox("Are you sure you want to delete " & ComboBox2.Text & "?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Delete Case")
         If UserAnswerremove = vbYes Then
             'If clicks yes then we remove the column & the item from the combo box
             DataGridView1.Columns.Remove(ComboBox2.Text)

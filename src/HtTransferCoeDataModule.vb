@@ -10,8 +10,6 @@ Module HtTransferCoeDataModule
     ''' </summary>
     Public Function HtTransferData(grd As DataGridView, unit As String)
 
-        Dim lReturnValue As Object = Nothing
-
         ' Clearing the columns also drops any existing rows. Each call therefore rebuilds the grid
         ' from empty, so switching units just means calling this again.
         grd.Columns.Clear()
@@ -126,7 +124,7 @@ Module HtTransferCoeDataModule
         Next
 
 
-        Return lReturnValue
+        Return Nothing
 
     End Function
 

@@ -74,7 +74,7 @@ AddFailed:
         Dim fi As System.IO.FileInfo
         aryFi = MyDir.GetFiles()
         For Each fi In aryFi
-            ListBox1.Items.Add(fi.Name.ToString)
+            ListBox1.Items.Add(fi.Name)
         Next
         Return myarray
 
