@@ -21,7 +21,6 @@ Public Class LoadForm
 
         projectsListBox.Items.Clear()
         Dim projectsFolderInfo As New DirectoryInfo(Application.StartupPath & "\Saved_Cases\")
-        Dim projectsFolder As String = Application.StartupPath & "\Saved_Cases\"
         Dim projectFiles As FileInfo()
 
         projectFiles = projectsFolderInfo.GetFiles("*.krd")
@@ -65,7 +64,6 @@ Public Class LoadForm
                     ' left in the folder.
                     projectsListBox.Items.Clear()
                     Dim projectsFolderInfo As New DirectoryInfo(Application.StartupPath & "\Saved_Cases\")
-                    Dim projectsFolder As String = Application.StartupPath & "\Saved_Cases\"
                     Dim projectFiles As FileInfo()
 
                     projectFiles = projectsFolderInfo.GetFiles("*.krd")

@@ -11,7 +11,6 @@ Public Class Paths
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' Set database path
         PathTextBox.Text = OpenFileDialog1.FileName
-        PathTextBox.Text = OpenFileDialog1.FileName
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -4,7 +4,7 @@ Public Class UserdatabaseReboilerspecs
         ' A file that cannot be created or written is reported instead of the added message.
         On Error GoTo AddFailed
         Dim path, IID As String
-        Dim sr As StreamWriter
+        Dim sw As StreamWriter
 
         path = Application.StartupPath
         ' The identifier becomes the file name. The list shows names with ".usrdb", so view and
@@ -17,32 +17,32 @@ Public Class UserdatabaseReboilerspecs
             End If
         End If
         ' CreateText truncates an existing file, so the overwrite prompt above is the only guard.
-        sr = File.CreateText(path & "\UserDB\Specs\" & IID)
+        sw = File.CreateText(path & "\UserDB\Specs\" & IID)
 
         ' The line order here is the file format: the view handler reads the same 18 lines back in
         ' this order, so a change to one must be matched in the other.
-        sr.WriteLine(UnitsComboBox.Text)
-        sr.WriteLine(identifierTextBox.Text)
-        sr.WriteLine(BDiameterTextBox.Text)
-        sr.WriteLine(NotubesTextBox.Text)
-        sr.WriteLine(TubePassesTextBox.Text)
-        sr.WriteLine(tubeIDTextBox.Text)
-        sr.WriteLine(tubeODTextBox.Text)
-        sr.WriteLine(tubepitchTextBox.Text)
-        sr.WriteLine(tubelengthTextBox.Text)
-        sr.WriteLine(bwgTextBox.Text)
-        sr.WriteLine(ThicknessTextBox.Text)
-        sr.WriteLine(ArrangementComboBox.Text)
+        sw.WriteLine(UnitsComboBox.Text)
+        sw.WriteLine(identifierTextBox.Text)
+        sw.WriteLine(BDiameterTextBox.Text)
+        sw.WriteLine(NotubesTextBox.Text)
+        sw.WriteLine(TubePassesTextBox.Text)
+        sw.WriteLine(tubeIDTextBox.Text)
+        sw.WriteLine(tubeODTextBox.Text)
+        sw.WriteLine(tubepitchTextBox.Text)
+        sw.WriteLine(tubelengthTextBox.Text)
+        sw.WriteLine(bwgTextBox.Text)
+        sw.WriteLine(ThicknessTextBox.Text)
+        sw.WriteLine(ArrangementComboBox.Text)
 
-        sr.WriteLine(DiameterUnit1Label.Text)
+        sw.WriteLine(DiameterUnit1Label.Text)
 
-        sr.WriteLine(DiameterUnit2Label.Text)
-        sr.WriteLine(DiameterUnit3Label.Text)
-        sr.WriteLine(PitchUnitLabel.Text)
-        sr.WriteLine(ThicknessUnitLabel.Text)
-        sr.WriteLine(LengthUnitLabel.Text)
+        sw.WriteLine(DiameterUnit2Label.Text)
+        sw.WriteLine(DiameterUnit3Label.Text)
+        sw.WriteLine(PitchUnitLabel.Text)
+        sw.WriteLine(ThicknessUnitLabel.Text)
+        sw.WriteLine(LengthUnitLabel.Text)
 
-        sr.Close()
+        sw.Close()
         MsgBox(identifierTextBox.Text & " has been added!")
         ' mydbfiles only appends to the list, so it is cleared first to avoid listing each file
         ' twice.
@@ -67,7 +67,6 @@ AddFailed:
     ''' clearing it first.
     ''' </summary>
     Private Function mydbfiles() As String()
-        Dim myarray() As String = Nothing
         On Error Resume Next
         Dim MyDir As New IO.DirectoryInfo(Application.StartupPath & "\UserDB\Specs\")
         Dim aryFi() As System.IO.FileInfo
@@ -76,7 +75,7 @@ AddFailed:
         For Each fi In aryFi
             ListBox1.Items.Add(fi.Name)
         Next
-        Return myarray
+        Return Nothing
 
     End Function
 
