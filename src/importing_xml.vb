@@ -11,34 +11,34 @@ Module importing_xml
             ' form's controls.
             Myxml_import = ""
 
-            Dim myXmlDoc As System.Xml.XmlNode 'Root node of the XML document
+            Dim myPropertiesNode As System.Xml.XmlNode 'Root node of the XML document
 
             'Create an xmnlDocument object
 
-            Dim xtbl As New System.Xml.XmlDocument
+            Dim myXmlDoc As New System.Xml.XmlDocument
 
             'Initialize the variables
 
             Dim content As String = ""
 
             'Load xml document into the memory
-            xtbl.XmlResolver = Nothing
-            xtbl.Load(mypath)
+            myXmlDoc.XmlResolver = Nothing
+            myXmlDoc.Load(mypath)
 
             'Read the root element
             'In this case it is Properties but can be any name you define
 
-            myXmlDoc = xtbl.GetElementsByTagName("Properties").Item(0)
+            myPropertiesNode = myXmlDoc.GetElementsByTagName("Properties").Item(0)
             ' GetElementsByTagName searches the whole document. The first Properties element in
             ' document order is used even if it is not the root, and Item(0) gives Nothing when
             ' there is none.
             Dim IS_Properties_xml As Boolean
 
-            ' If no Properties element was found, myXmlDoc is Nothing and reading Name raises an
+            ' If no Properties element was found, myPropertiesNode is Nothing and reading Name raises an
             ' error. Under Resume Next, execution carries on into the Then branch, so the flag is
             ' set False. The flag also starts as False, so a failed test always leads to the
             ' warning below.
-            If myXmlDoc.Name = Nothing Then
+            If myPropertiesNode.Name = Nothing Then
                 IS_Properties_xml = False
             Else
                 IS_Properties_xml = True
@@ -59,7 +59,7 @@ Module importing_xml
 
             ' Only direct children of Properties named Property or Units are read; any other child
             ' is ignored.
-            For Each myXmlNode As Xml.XmlNode In myXmlDoc.ChildNodes
+            For Each myXmlNode As Xml.XmlNode In myPropertiesNode.ChildNodes
 
                 'XML File will always start with a property tag
 
