@@ -34,7 +34,7 @@ Public Class BWGForm
 
         ' It is used when we need to show
 
-        Dim InitialValue As Double = 0
+        Dim Thickness As Double = 0
         If USUnits = True Then
             ' Text is compared as a number, so "07" also matches 7. Typed text that matches no
             ' gauge, including the initial "0", leaves the label and unit unchanged.
@@ -203,7 +203,7 @@ Public Class BWGForm
         End If
 
         ' The thickness is delivered through the label, and the returned value is always 0.
-        Return InitialValue
+        Return Thickness
 
     End Function
     ''' <summary>
@@ -213,85 +213,85 @@ Public Class BWGForm
     ''' </summary>
     Private Function BWG_Thickness_2(ByVal BWG As TextBox) As Double
 
-        Dim InitialValue As Double = 0
+        Dim Thickness As Double = 0
 
         If USUnits = True Then
             ' Uses the same inch table as BWG_Thickness, so a change to one table must be made in
             ' both.
             If BWG.Text = 7 Then
-                InitialValue = 0.18
+                Thickness = 0.18
             End If
             If BWG.Text = 8 Then
-                InitialValue = 0.165
+                Thickness = 0.165
             End If
             If BWG.Text = 10 Then
-                InitialValue = 0.134
+                Thickness = 0.134
             End If
             If BWG.Text = 11 Then
-                InitialValue = 0.12
+                Thickness = 0.12
             End If
             If BWG.Text = 12 Then
-                InitialValue = 0.109
+                Thickness = 0.109
             End If
             If BWG.Text = 13 Then
-                InitialValue = 0.095
+                Thickness = 0.095
             End If
             If BWG.Text = 14 Then
-                InitialValue = 0.083
+                Thickness = 0.083
             End If
             If BWG.Text = 15 Then
-                InitialValue = 0.072
+                Thickness = 0.072
             End If
             If BWG.Text = 16 Then
-                InitialValue = 0.065
+                Thickness = 0.065
             End If
             If BWG.Text = 17 Then
-                InitialValue = 0.058
+                Thickness = 0.058
             End If
             If BWG.Text = 18 Then
-                InitialValue = 0.049
+                Thickness = 0.049
             End If
             If BWG.Text = 20 Then
-                InitialValue = 0.035
+                Thickness = 0.035
             End If
             If BWG.Text = 22 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 24 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 26 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 27 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 28 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 29 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 30 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 31 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 32 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 33 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 34 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 35 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 36 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             unitlbl.Text = "in"
         End If
@@ -299,85 +299,85 @@ Public Class BWGForm
         ' are set.
         If SIUnits = True Then
             If BWG.Text = 7 Then
-                InitialValue = 4.572
+                Thickness = 4.572
             End If
             If BWG.Text = 8 Then
-                InitialValue = 4.191
+                Thickness = 4.191
             End If
             If BWG.Text = 10 Then
-                InitialValue = 3.4036
+                Thickness = 3.4036
             End If
             If BWG.Text = 11 Then
-                InitialValue = 3.048
+                Thickness = 3.048
             End If
             If BWG.Text = 12 Then
-                InitialValue = 2.7686
+                Thickness = 2.7686
             End If
             If BWG.Text = 13 Then
-                InitialValue = 2.413
+                Thickness = 2.413
             End If
             If BWG.Text = 14 Then
-                InitialValue = 2.1082
+                Thickness = 2.1082
             End If
             If BWG.Text = 15 Then
-                InitialValue = 1.8288
+                Thickness = 1.8288
             End If
             If BWG.Text = 16 Then
-                InitialValue = 1.651
+                Thickness = 1.651
             End If
             If BWG.Text = 17 Then
-                InitialValue = 1.4732
+                Thickness = 1.4732
             End If
             If BWG.Text = 18 Then
-                InitialValue = 1.2446
+                Thickness = 1.2446
             End If
             If BWG.Text = 20 Then
-                InitialValue = 0.889
+                Thickness = 0.889
             End If
             If BWG.Text = 22 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 24 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 26 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 27 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 28 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 29 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 30 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 31 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 32 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 33 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 34 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 35 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             If BWG.Text = 36 Then
-                InitialValue = "Demo"
+                Thickness = "Demo"
             End If
             unitlbl.Text = "mm"
         End If
 
 
-        Return InitialValue
+        Return Thickness
 
     End Function
 End Class
