@@ -209,7 +209,7 @@ Partial Public Class Data1
     Private Sub TubepitchTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TubepitchTextBox.TextChanged
         On Error Resume Next
 
-        Dim afterd As Double
+        Dim Clearance As Double
 
         ' In VB an empty string equals Nothing, so a blank diameter or pitch leaves the clearance
         ' box untouched.
@@ -217,12 +217,12 @@ Partial Public Class Data1
             Exit Sub
         End If
 
-        Dim PTRStr As Double = CDbl(TubepitchTextBox.Text)
-        Dim OutDStr As Double = CDbl(TubeoutsidediameterTextBox.Text)
+        Dim TubeP As Double = CDbl(TubepitchTextBox.Text)
+        Dim TubeDo As Double = CDbl(TubeoutsidediameterTextBox.Text)
         ' Clearance between tubes is pitch minus outside diameter, rounded to three decimals. For
         ' example, 1.25 - 1.0 gives "0.250", which is stored as 0.25 and shown as "0.25".
-        afterd = FormatNumber(PTRStr - OutDStr, 3)
-        CLTextBox.Text = afterd
+        Clearance = FormatNumber(TubeP - TubeDo, 3)
+        CLTextBox.Text = Clearance
 
     End Sub
 
@@ -230,15 +230,15 @@ Partial Public Class Data1
     Private Sub TubeoutsidediameterTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TubeoutsidediameterTextBox.TextChanged
         On Error Resume Next
 
-        Dim afterd As Double
+        Dim Clearance As Double
         If TubepitchTextBox.Text = Nothing Or TubeoutsidediameterTextBox.Text = Nothing Then
             Exit Sub
         End If
 
-        Dim PTRStr As Double = CDbl(TubepitchTextBox.Text)
-        Dim OutDStr As Double = CDbl(TubeoutsidediameterTextBox.Text)
-        afterd = FormatNumber(PTRStr - OutDStr, 3)
-        CLTextBox.Text = afterd
+        Dim TubeP As Double = CDbl(TubepitchTextBox.Text)
+        Dim TubeDo As Double = CDbl(TubeoutsidediameterTextBox.Text)
+        Clearance = FormatNumber(TubeP - TubeDo, 3)
+        CLTextBox.Text = Clearance
     End Sub
 
 
