@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Jobs 11 to 16: the property file import, user components, reboiler specs, the Excel import,
+''' The property file import, user components, reboiler specs, the Excel import,
 ''' saved projects and the property database location.
 ''' </summary>
 Public Class DatabaseTests

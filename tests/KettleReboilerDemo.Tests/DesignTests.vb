@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 1 to 6: the main window, a demo example through Data1 to Calc2's results and the summary.
+''' The main window, a demo example through Data1 to Calc2's results and the summary.
 ''' </summary>
 Public Class DesignTests
 

@@ -1,7 +1,7 @@
 Imports System.Drawing.Printing
 
 ''' <summary>
-''' Jobs 6, 7 and 16 to 19: printing the summary, the case list, the database location, the
+''' Printing the summary, the case list, the database location, the
 ''' reference tables, the calculation settings, and About, help and exit.
 ''' </summary>
 Public Class OtherJobsTests

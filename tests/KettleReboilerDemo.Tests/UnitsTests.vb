@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 8 to 10: the session's units window and menu items, the default units file and the
+''' The session's units window and menu items, the default units file and the
 ''' unit converter.
 ''' </summary>
 Public Class UnitsTests
