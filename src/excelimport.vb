@@ -94,8 +94,8 @@ Partial Public Class excelimport
         Dim cellrefstreamwriter As IO.StreamWriter
         ' The file sits beside the executable and is overwritten on each save. Its 27 lines are,
         ' in order: the workbook path, the sheet name, 13 shell-side references and 12 tube-side
-        ' references. impportloadcellsrefButton_Click reads them back in exactly this order, so a line added,
-        ' removed or moved here must be changed there too.
+        ' references. impportloadcellsrefButton_Click reads them back in exactly this order, so a
+        ' line added, removed or moved here must be changed there too.
         cellrefstreamwriter = New IO.StreamWriter(Application.StartupPath & "\cellref.dat")
         cellrefstreamwriter.WriteLine(FileTextBox.Text)
         cellrefstreamwriter.WriteLine(SheetnameTextBox.Text)
@@ -142,8 +142,8 @@ SaveFailed:
         Try
             Dim cellrefstreamreader As IO.StreamReader
             cellrefstreamreader = New IO.StreamReader(Application.StartupPath & "\cellref.dat")
-            ' This read must stay in step with the write order in importsaecellrefButton_Click. One line out of
-            ' place shifts every later reference into the wrong box.
+            ' This read must stay in step with the write order in importsaecellrefButton_Click. One
+            ' line out of place shifts every later reference into the wrong box.
             FileTextBox.Text = cellrefstreamreader.ReadLine()
             SheetnameTextBox.Text = cellrefstreamreader.ReadLine()
             simportedcellnamecellrefTextBox.Text = cellrefstreamreader.ReadLine()

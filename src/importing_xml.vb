@@ -34,8 +34,8 @@ Module importing_xml
             ' there is none.
             Dim IS_Properties_xml As Boolean
 
-            ' If no Properties element was found, myPropertiesNode is Nothing and reading Name raises an
-            ' error. Under Resume Next, execution carries on into the Then branch, so the flag is
+            ' If no Properties element was found, myPropertiesNode is Nothing and reading Name raises
+            ' an error. Under Resume Next, execution carries on into the Then branch, so the flag is
             ' set False. The flag also starts as False, so a failed test always leads to the
             ' warning below.
             If myPropertiesNode.Name = Nothing Then

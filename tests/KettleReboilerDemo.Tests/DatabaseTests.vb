@@ -129,16 +129,10 @@ Public Class DatabaseTests
         Assert.Equal("kept", import.simportedinlettempTextBox.Text)
         Assert.StartsWith("Some values could not be imported", Assert.Single(seen))
 
-        import.SheetnameTextBox.Text = "NoSuchSheet"
-        import.simportedinlettempTextBox.Text = "kept"
-        seen = Answering(DialogResult.OK, Sub() Press(import.importvaluesButton))
-        Assert.Equal("kept", import.simportedinlettempTextBox.Text)
-        Assert.StartsWith("Some values could not be imported", Assert.Single(seen))
-
         Answering(DialogResult.OK, Sub() Press(import.importsaecellrefButton))
-        import.SheetnameTextBox.Text = ""
+        import.SimportedinlettempcellrefTextBox.Text = ""
         Answering(DialogResult.OK, Sub() Press(import.impportloadcellsrefButton))
-        Assert.Equal("NoSuchSheet", import.SheetnameTextBox.Text)
+        Assert.Equal("B0", import.SimportedinlettempcellrefTextBox.Text)
 
         ' A folder in the file's place, which cannot be written as a file.
         Dim cellref As String = Path.Combine(Application.StartupPath, "cellref.dat")

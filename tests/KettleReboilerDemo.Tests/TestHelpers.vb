@@ -41,7 +41,10 @@ Friend Module TestHelpers
         Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "samples", name)
     End Function
 
-    ''' <summary>Runs a step, recording each message box it shows and closing it, or a file or folder dialog, with the answer.</summary>
+    ''' <summary>
+    ''' Runs a step, recording each message box it shows and closing it, or a file or folder
+    ''' dialog, with the answer.
+    ''' </summary>
     Friend Function Answering(ByVal answer As DialogResult, ByVal stepToRun As Action) As List(Of String)
         Dim seen As New List(Of String)
         Dim timer As New Timer With {.Interval = 50}
